@@ -439,7 +439,7 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button39_Click(sender As System.Object, e As System.EventArgs)
-        UpdaterV2.Show()
+        CheckOnline.Show()
     End Sub
 
     Private Sub Button40_Click(sender As System.Object, e As System.EventArgs) Handles Button40.Click
@@ -467,7 +467,7 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button9_Click_1(sender As System.Object, e As System.EventArgs)
-        Dim ad As New UpdaterV2
+        Dim ad As New CheckOnline
         ad.Show()
         ad.BringToFront()
     End Sub

@@ -50,7 +50,6 @@ Partial Public Class CoreSettings
         End Try
     End Sub
 
-    Dim policypath_sowarn$
     Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox3.CheckedChanged
         Try
             CoreSettingsLog("Applications/Startup", "Updating Policy now...")

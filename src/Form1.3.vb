@@ -115,7 +115,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FmgrToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FmgrToolStripMenuItem.Click
-        fmgr.Show()
+        fmgrv2.Show()
     End Sub
 
     Private Sub RpgToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RpgToolStripMenuItem.Click
@@ -365,7 +365,7 @@ Partial Public Class Form1
         Me.AutoUpdateCheck.Stop()   'This will stop the Service.
         OngoingThing.log("[AUP] The Automatic Online Updates Service has stopped.")
         Dim t As Thread
-        t = New Thread(Function() Me.InitThreadedUpdate)
+        t = New Thread(Sub() Me.InitThreadedUpdate())
         t.Start()
         OngoingThing.log("[AUP] Automatic Online Updates is checking...done!")
         OngoingThing.log("[AUP] Service has stopped.")

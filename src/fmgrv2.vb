@@ -149,7 +149,7 @@ Public Class fmgrv2
             Debug.WriteLine("[fmrg] [SuperReload] Searching...")
             ' If GetDirectories throws, for example on a missing folder or denied access, no
             ' folders are listed and nothing is reported.
-            For Each dir In My.Computer.FileSystem.GetDirectories(currentlocation)
+            For Each dir As String In My.Computer.FileSystem.GetDirectories(currentlocation)
                 Try
                     Dim dirmod = dir
                     ' Removing currentlocation and then every "\" leaves the bare name: "c:\Users"
@@ -367,7 +367,7 @@ Public Class fmgrv2
         Try
 
             Debug.WriteLine("[fmrg] [SuperReload] Searching...")
-            For Each dir In My.Computer.FileSystem.GetDirectories(currentlocation)
+            For Each dir As String In My.Computer.FileSystem.GetDirectories(currentlocation)
                 Try
                     Dim dirmod = dir
                     dirmod = dirmod.Replace(currentlocation, Nothing)

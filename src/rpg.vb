@@ -1,0 +1,4 @@
+' Placeholder until its issue is done: the members its callers use.
+Public Class rpg
+    Inherits System.Windows.Forms.Form
+End Class
