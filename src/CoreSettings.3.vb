@@ -155,9 +155,9 @@ Partial Public Class CoreSettings
         'Opacity policy. This is currently system wide.
         cs("Applying F1Ops policy...")
         Try
-            If My.Computer.FileSystem.FileExists("c:\sccwgui\inf\f1ops.dll") Then
+            If My.Computer.FileSystem.FileExists("C:\melsatix\inf\f1ops.dll") Then
                 'shows setting policy
-                Dim opacitysett As Double = My.Computer.FileSystem.ReadAllText("c:\sccwgui\inf\f1ops.dll")
+                Dim opacitysett As Double = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
                 Me.Opacity = opacitysett
                 Try
                     ' The file value is scaled by 1000 for the slider, e.g. 0.85 becomes 850. If

@@ -210,7 +210,7 @@ Partial Public Class CoreSettings
         Try
             ' The opacity is kept as plain text in this file. A failed write is ignored, and the
             ' new opacity still applies for this session.
-            My.Computer.FileSystem.WriteAllText("c:\sccwgui\inf\f1ops.dll", Form1.appopacit.ToString, False)
+            My.Computer.FileSystem.WriteAllText("C:\melsatix\inf\f1ops.dll", Form1.appopacit.ToString, False)
         Catch ex As Exception
 
         End Try
@@ -367,7 +367,7 @@ Partial Public Class CoreSettings
 
         ElseIf CBool(STRES.RS) = True Then
             ' Emptying this file clears the stored opacity that TrackBar1 writes.
-            My.Computer.FileSystem.WriteAllText("c:\sccwgui\inf\f1ops.dll", "", False)
+            My.Computer.FileSystem.WriteAllText("C:\melsatix\inf\f1ops.dll", "", False)
             successbox.Show()
         Else
 

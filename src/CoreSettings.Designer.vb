@@ -1754,8 +1754,6 @@ Partial Class CoreSettings
         'CheckBox3
         '
         Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Checked = True
-        Me.CheckBox3.CheckState = System.Windows.Forms.CheckState.Indeterminate
         Me.CheckBox3.Location = New System.Drawing.Point(283, 46)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(119, 21)

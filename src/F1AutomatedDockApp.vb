@@ -128,7 +128,7 @@ FORWARDINGOUT:
 
             End If
         Else
-            For Each pr In System.Diagnostics.Process.GetProcesses
+            For Each pr In System.Diagnostics.Process.GetProcessesByName(processname)
                 If pr.ProcessName.ToString = processname Then
                     Try
                         ' Reading Modules can throw for processes this program may not inspect.

@@ -222,7 +222,7 @@ Partial Public Class Form1
             ' ReadAllText returns text that is converted implicitly to Double. A missing file or
             ' non-numeric content throws, appopacit keeps its default of 1, and the crash dialog
             ' is shown.
-            appopacit = My.Computer.FileSystem.ReadAllText("c:\melsatix\inf\f1ops.dll")
+            appopacit = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
         Catch ex As Exception
             unsignedAppCrashLog = "An error occurred whilst loading f1ops.dll." + Environment.NewLine + "Please check your TalneVia Settings configuration is correct. Some values have been reset to default."
             UnsignedCrash()
@@ -291,7 +291,7 @@ Partial Public Class Form1
             Dim dumpyn As Boolean = False
             ' Any process whose name appears anywhere in this exclusion text is skipped, including
             ' names that are only part of a longer entry.
-            Dim txtx As String = My.Computer.FileSystem.ReadAllText("c:\melsatix\CGSYSPROC.gui")
+            Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
             Dim ie As Diagnostics.Process
             For Each ie In System.Diagnostics.Process.GetProcesses
                 If txtx.Contains(ie.ProcessName.ToString) Then
@@ -426,7 +426,7 @@ Partial Public Class Form1
         ' If the exclusion list has been deleted, the timer stops and ForceUpdateProcs rewrites
         ' the file and restarts it. If that write fails, the error is swallowed and the timer
         ' stays stopped.
-        If My.Computer.FileSystem.FileExists("C:\melsatix\cgsysproc.gui") Then
+        If My.Computer.FileSystem.FileExists("C:\melsatix\CGSYSPROC.gui") Then
 
         Else
             procCheck.Stop()
@@ -474,7 +474,7 @@ Partial Public Class Form1
                     log("detect")
                     ' The file is read again for every process on every tick. If it is missing,
                     ' the read throws and the Catch below shows the crash dialog.
-                    Dim txtx As String = My.Computer.FileSystem.ReadAllText("c:\melsatix\CGSYSPROC.gui")
+                    Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
                     If txtx.Contains(prox.ProcessName.ToString) Then
                         'Do nothing
                     Else

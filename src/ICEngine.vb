@@ -18,7 +18,7 @@ Module ICEngine
         If PolicyName = "SOWARN" Then
             log("[CheckPolicy] Checking policy SOWARN.")
             Dim directory As String
-            directory = "C:\CGUI\Programs\sowarn\policy.cgui"
+            directory = "C:\sccwgui\Programs\sowarn\policy.cgui"
             If My.Computer.FileSystem.FileExists(directory) Then
                 Try
                     Dim SLPolicy As String = My.Computer.FileSystem.ReadAllText(directory)

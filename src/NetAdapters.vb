@@ -59,10 +59,10 @@ Public Class NetAdapters
         End If
 
         Try
-            If My.Computer.FileSystem.FileExists("c:\cgui\inf\f1ops.dll") Then
+            If My.Computer.FileSystem.FileExists("C:\melsatix\inf\f1ops.dll") Then
                 ' The file text must parse as a Double. Any other text throws, the Catch ignores
                 ' it, and the opacity stays at its default.
-                Dim a As Double = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\f1ops.dll")
+                Dim a As Double = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
                 Me.Opacity = a
             Else
                 Me.Opacity = Form1.appopacit

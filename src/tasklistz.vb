@@ -163,7 +163,7 @@ Public Class tasklistz
         Log("Preinit started...")
         Log("Generating autostart application database in memory...")
         ' x is matched against True and False through Select Case.
-        Dim x = ICEngine.CheckForDir("c:\cgui\autostart")
+        Dim x = ICEngine.CheckForDir("C:\cgui\autostart")
         Select Case x
             Case CBool(True)
                 OngoingThing.log("[Tasklistz] Verifying autostart applications, please wait...")

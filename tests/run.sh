@@ -3,15 +3,15 @@
 # a time, on $DISPLAY when set and on Xvfb otherwise.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
-dotnet build "$here/TalneVia.Tests/TalneVia.Tests.vbproj" -nologo -v q
+dotnet build "$here/TalneVia.Tests/TalneVia.Tests.vbproj" -nologo -v q -nodeReuse:false -p:UseSharedCompilation=false
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 dll="$here/TalneVia.Tests/bin/Debug/net48/TalneVia.Tests.dll"
 out=$(mktemp)
 set +e
 if [ -n "$DISPLAY" ]; then
-    mono "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
+    mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
 else
-    xvfb-run -a -s "-screen 0 1920x1080x24" mono "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
+    xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
 fi
 rc=${PIPESTATUS[0]}
 set -e

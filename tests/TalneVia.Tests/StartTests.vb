@@ -57,9 +57,9 @@ Public Class StartTests
                                              Assert.Contains("Exit TalneVia", c.Label3.Text)
                                              c.Button2.PerformClick()
                                          End Sub)
-            Ui.AnswerMessageBox("No", Sub(box) askedAgain = True, 3000)
+            Ui.AnswerMessageBox("No", Sub(box) askedAgain = True, 1000)
             dock.ExitToolStripMenuItem.PerformClick()
-            Ui.WaitFor(Function() False, 500)
+            Ui.WaitFor(Function() False, 1500)
             Assert.False(askedAgain)
             ' Yes: STRES.RS is True and the yes/no box follows; its No keeps the program running.
             Dim rsAtQuestion As Boolean? = Nothing

@@ -59,6 +59,33 @@ Public Module Ui
         poll.Start()
     End Sub
 
+    ''' <summary>Starts the dock as the program does: the default Form1, shown, so its Load runs.</summary>
+    Public Function StartDock() As TalneVia.Form1
+        Dim dock = TalneVia.My.MyProject.Forms.Form1
+        dock.Show()
+        Return dock
+    End Function
+
+    ''' <summary>
+    ''' Closes every open form and the default instances. A task manager's worker thread never
+    ''' ends (the form suspends it on close): it is resumed and aborted so the run can end.
+    ''' </summary>
+    Public Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim worker = TryCast(f.GetType().GetField("thread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), Threading.Thread)
+            f.Dispose()
+            If worker IsNot Nothing AndAlso worker.IsAlive Then
+#Disable Warning BC40000
+                If (worker.ThreadState And Threading.ThreadState.Suspended) <> 0 Then worker.Resume()
+#Enable Warning BC40000
+                worker.Abort()
+                worker.Join(5000)
+            End If
+        Next
+        TalneVia.My.MyProject.Forms.Form1 = Nothing
+        TalneVia.My.MyProject.Forms.OngoingThing = Nothing
+    End Sub
+
     ''' <summary>Pumps messages until the condition holds or the time is up; returns the condition.</summary>
     Public Function WaitFor(condition As Func(Of Boolean), Optional timeoutMs As Integer = 20000) As Boolean
         Dim started = Environment.TickCount
