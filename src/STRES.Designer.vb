@@ -26,7 +26,6 @@ Partial Class STRES
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Opacity = 0.6R
         Me.ShowInTaskbar = False
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer), CType(CType(25, Byte), Integer))

@@ -3,4 +3,8 @@
 ''' </summary>
 Public Class STRES
     Public RS As Boolean = False
+
+    Private Sub STRES_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Bounds = Screen.PrimaryScreen.Bounds
+    End Sub
 End Class
