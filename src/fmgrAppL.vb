@@ -50,7 +50,7 @@ Public Class fmgrAppL
         Try
             ' The shortcut file holds just the path to start, so the grid text plus the extension
             ' locates it.
-            Dim AppLPPT As String = My.Computer.FileSystem.ReadAllText(InstDir & DataGridView1.CurrentCell.Value.ToString & ".appl")
+            Dim AppLPPT As String = My.Computer.FileSystem.ReadAllText(InstDir & DataGridView1.CurrentCell.Value.ToString & ".AppL")
             Try
                 Process.Start(AppLPPT)
             Catch ex As Exception

@@ -1,6 +1,21 @@
-' Placeholder until its issue is done: the members its callers use.
+''' <summary>
+''' Asks before fmgrv2 deletes a file. The caller adds the path to Label2's own text and reads
+''' a2t once ShowDialog returns: True only when the user answered Yes.
+''' </summary>
 Public Class fmgrv2_df
-    Inherits System.Windows.Forms.Form
     Public a2t As Boolean = False
-    Friend WithEvents Label2 As New Label
+
+    Private Sub fmgrv2_df_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Opacity = Form1.appopacit
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        a2t = True
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        a2t = False
+        Me.Close()
+    End Sub
 End Class
