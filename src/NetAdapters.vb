@@ -106,9 +106,8 @@ Public Class NetAdapters
                     spd = "40.0 Gbps"
                 End If
                 Debug.WriteLine("[NetAdapters] Getting address...")
-                ' An adapter with no unicast address makes this index throw. The Catch then ends
-                ' the refresh, and only the rows added so far stay in the grid.
-                Dim addr As String = sp.GetIPProperties.UnicastAddresses(0).Address.ToString
+                ' An adapter with no unicast address is listed with an empty address.
+                Dim addr As String = ""
                 Debug.WriteLine("[NetAdapters] Gathering IP information...")
                 Dim details As UnicastIPAddressInformationCollection = sp.GetIPProperties.UnicastAddresses
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")

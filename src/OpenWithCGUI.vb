@@ -54,7 +54,7 @@ Public Class OpenWithCGUI
             Select Case DataGridView1.CurrentCell.Value.ToString
 
                 Case "[Default] Process Starter"
-                    Me.defaultproclaunch()
+                    startproc(Me.applicationpath, Nothing)
 
                 Case "Notepad"
                     startproc("notepad", Me.applicationpath)

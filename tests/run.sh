@@ -7,11 +7,14 @@ dotnet build "$here/TalneVia.Tests/TalneVia.Tests.vbproj" -nologo -v q -nodeReus
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 dll="$here/TalneVia.Tests/bin/Debug/net48/TalneVia.Tests.dll"
 out=$(mktemp)
+# The program pings public names (bstrap, CoreSettings, the dock's network label): the tests run
+# in a network namespace of their own, where only loopback is up.
+isolated() { unshare -rn sh -c 'ip link set lo up && exec "$@"' sh "$@"; }
 set +e
 if [ -n "$DISPLAY" ]; then
-    mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
+    isolated mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
 else
-    xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
+    isolated xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" "$dll" -parallel none -noappdomain "$@" | tee "$out"
 fi
 rc=${PIPESTATUS[0]}
 set -e

@@ -1,0 +1,109 @@
+''' <summary>File Explorer (fmgrv2): browsing a folder typed in the path box, Search, Open, Open using and mnd.</summary>
+<Collection("ui")>
+Public Class FileExplorerTests
+
+    ''' <summary>A folder "docs" in the test folder with two folders, a text file and a script that leaves "ran".</summary>
+    Friend Shared Function MakeDocs(folder As TestFolder) As String
+        Dim docs = IO.Path.Combine(folder.Path, "docs")
+        Directory.CreateDirectory(IO.Path.Combine(docs, "letters"))
+        Directory.CreateDirectory(IO.Path.Combine(docs, "photos"))
+        File.WriteAllText(IO.Path.Combine(docs, "notes.txt"), "notes")
+        Dim script = IO.Path.Combine(docs, "run.sh")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch """ & IO.Path.Combine(folder.Path, "ran") & """" & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Return docs & "/"
+    End Function
+
+    ''' <summary>The File Explorer the dock menu opens, showing the folder typed in its path box.</summary>
+    Friend Shared Function Browse(path As String) As fmgrv2
+        Ui.StartDock().FileExplorerToolStripMenuItem.PerformClick()
+        Dim explorer = Application.OpenForms.OfType(Of fmgrv2)().Single()
+        explorer.TextBox1.Text = path
+        explorer.Button3.PerformClick()
+        Return explorer
+    End Function
+
+    Friend Shared Function Names(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+    End Function
+
+    ''' <summary>Double-clicks a grid row's cell as a user does.</summary>
+    Friend Shared Sub DoubleClick(grid As DataGridView, text As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = text).Index
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ''' <summary>The text of a message box (Mono's MessageBoxForm keeps it in msgbox_text).</summary>
+    Friend Shared Function MessageText(box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+    End Function
+
+    <Fact>
+    Public Sub PathBoxListsFolderSearchFiltersAndOpenRunsFile()
+        Using folder As New TestFolder()
+            Try
+                Dim explorer = Browse(MakeDocs(folder))
+                Assert.Equal({"letters", "photos"}, Names(explorer.DataGridView1))
+                Assert.Equal({"notes.txt", "run.sh"}, Names(explorer.DataGridView2))
+                explorer.searchbox.Text = "ph"
+                explorer.Button4.PerformClick()
+                Assert.Equal({"photos"}, Names(explorer.DataGridView1))
+                Assert.Empty(Names(explorer.DataGridView2))
+                explorer.searchbox.Text = "run"
+                explorer.Button4.PerformClick()
+                explorer.DataGridView2.CurrentCell = explorer.DataGridView2.Rows(0).Cells(0)
+                explorer.OpenToolStripMenuItem.PerformClick()
+                Assert.True(Ui.WaitFor(Function() File.Exists(folder.Item("ran")), 5000))
+                Assert.Empty(Application.OpenForms.OfType(Of AppCrash)())
+            Finally
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileTheShellCannotStartAndOpenUsingOpenOpenWith()
+        Using folder As New TestFolder()
+            Try
+                Dim docs = MakeDocs(folder)
+                Dim explorer = Browse(docs)
+                Dim seen As New List(Of String)
+                Dim answer = Sub(o As OpenWithCGUI)
+                                 seen.Add(o.applicationpath & " " & o.ApplicationType)
+                                 o.Close()
+                             End Sub
+                ' No program here opens a text file: the double-click falls to Open With.
+                Ui.WhenShown(Of OpenWithCGUI)(answer)
+                DoubleClick(explorer.DataGridView2, "notes.txt")
+                Ui.WhenShown(Of OpenWithCGUI)(answer)
+                explorer.OpenUsingToolStripMenuItem.PerformClick()
+                Assert.Equal({docs & "notes.txt txt", docs & "notes.txt txt"}, seen)
+            Finally
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddNetworkDriveListsFreeLettersAndRefusesInvalidOne()
+        Using folder As New TestFolder()
+            Try
+                Dim explorer = Browse(MakeDocs(folder))
+                DoubleClick(explorer.driview, "+ Add Network Drive")
+                Dim map = Application.OpenForms.OfType(Of mnd)().Single()
+                Dim free = "abcdefghijklmnopqrstuvwxyz".Where(Function(l) Not Directory.Exists(l & ":\")).Select(Function(l) l & ":")
+                Assert.Equal(free, map.SelectedDrive.Items.Cast(Of String)())
+                map.SelectedDrive.Text = "z:"
+                Assert.Equal("z:", map.SelectedDrive.Text)
+                Dim said As String = Nothing
+                Ui.AnswerMessageBox("OK", Sub(box) said = MessageText(box))
+                map.SelectedDrive.Text = "1:"
+                Assert.Equal("Invalid drive specification", said)
+                Assert.Equal("", map.SelectedDrive.Text)
+            Finally
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+End Class
