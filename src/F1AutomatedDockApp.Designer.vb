@@ -73,6 +73,7 @@ Partial Class F1AutomatedDockApp
         Me.Font = New System.Drawing.Font("Calibri", 8.0!)
         Me.ForeColor = System.Drawing.Color.White
         Me.Name = "F1AutomatedDockApp"
+        Me.ShowInTaskbar = False
         Me.Text = "F1AutomatedDockApp"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -157,6 +157,8 @@ FORWARDINGOUT:
         TextBox1.Text = "init for " & processname
 
         OngoingThing.log("[" & Me.Text & "] [" & processname & "] Init now, please wait....")
+        ' The designer sets it already: a change here remakes the window, which Mono leaves without
+        ' a handle, so Close would dispose the form without FormClosing.
         Me.ShowInTaskbar = False
 
 
