@@ -76,10 +76,13 @@ Public Class PathsTests
                 File.WriteAllText(IO.Path.Combine(folder.Item("C:\cgui\autostart"), "notes.exe"), "")
                 File.WriteAllText(folder.Item("c:\cgui\CGSYSPROC.gui"), "init")
                 Dim dock = Ui.StartDock()
+                ' WINE mode (the code's own switch) skips the CPU-speed loop, whose thread would never end.
+                errorSTRs.IsWineSystem = True
                 dock.TaskManagerToolStripMenuItem.PerformClick()
                 Dim taskManager = Application.OpenForms.OfType(Of tasklistz)().Single()
                 Assert.Contains("notes", taskManager.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(0).Value)))
             Finally
+                errorSTRs.IsWineSystem = False
                 Ui.CloseAll()
             End Try
         End Using

@@ -66,21 +66,10 @@ Public Module Ui
         Return dock
     End Function
 
-    ''' <summary>
-    ''' Closes every open form and the default instances. A task manager's worker thread never
-    ''' ends (the form suspends it on close): it is resumed and aborted so the run can end.
-    ''' </summary>
+    ''' <summary>Closes every open form and the default instances.</summary>
     Public Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            Dim worker = TryCast(f.GetType().GetField("thread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), Threading.Thread)
             f.Dispose()
-            If worker IsNot Nothing AndAlso worker.IsAlive Then
-#Disable Warning BC40000
-                If (worker.ThreadState And Threading.ThreadState.Suspended) <> 0 Then worker.Resume()
-#Enable Warning BC40000
-                worker.Abort()
-                worker.Join(5000)
-            End If
         Next
         TalneVia.My.MyProject.Forms.Form1 = Nothing
         TalneVia.My.MyProject.Forms.OngoingThing = Nothing
