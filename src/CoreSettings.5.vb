@@ -123,7 +123,7 @@ Partial Public Class CoreSettings
     End Sub
 
     Sub updcleanup()
-        Dim rmfile() As String = {"c:\melsatix\lver.txt", "c:\melsatix\ltyp.txt", "c:\melsatix\lbui.txt", "c:\melsatix\potupd.exe", "c:\melsatix\programs\onlineupdates\cgui.exe", "c:\melsatix\programs\onlineupdates\cguiaupd32.exe", "c:\melsatix\programs\onlineupdates\latestbuild.inf", "c:\melsatix\programs\onlineupdates\latestdate.inf", "c:\melsatix\programs\onlineupdates\latestversion.inf"}
+        Dim rmfile() As String = {"c:\melsatix\lver.txt", "c:\melsatix\ltyp.txt", "c:\melsatix\lbui.txt", "c:\melsatix\potupd.exe", "c:\melsatix\programs\onlineupdates\cgui.exe", "c:\melsatix\programs\OnlineUpdates\CGUIAUPD32.exe", "c:\melsatix\programs\onlineupdates\latestbuild.inf", "c:\melsatix\programs\onlineupdates\latestdate.inf", "c:\melsatix\programs\onlineupdates\latestversion.inf"}
         For i1 As Integer = 0 To rmfile.Length - 1
             OngoingThing.log("[CoreSettings] [GLV] Cleaning up left over file: " + rmfile(i1).ToString)
             Try
@@ -140,7 +140,7 @@ Partial Public Class CoreSettings
             OngoingThing.log("[CoreSettings] [GLV] Verifying update before run....")
             If modularity.eMD5this("c:\melsatix\programs\onlineupdates\cgui.exe").ToString = storedupdate5.ToString Then
                 Try
-                    Process.Start("c:\melsatix\programs\onlineupdates\cguiaupd32.exe")
+                    Process.Start("c:\melsatix\programs\OnlineUpdates\CGUIAUPD32.exe")
                 Catch ex As Exception
                     OngoingThing.log("[CoreSettings] [GLV] [ERROR] Unable to start the update application. Please restart TalneVia and try again.")
                 End Try

@@ -487,7 +487,7 @@ Partial Public Class Form1
 
         Try
             My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/latest.txt",
-                                             lverloc)
+                                             lverloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(lverloc) Then
                 ParseBuilds()
@@ -503,7 +503,7 @@ Partial Public Class Form1
     Public Sub GetLatestDate()
         Try
             My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/latest.txt",
-                                             ldateloc)
+                                             ldateloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(ldateloc) Then
 
@@ -518,7 +518,7 @@ Partial Public Class Form1
     Public Sub getlatestbuild()
         Try
             My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/latest.txt",
-                                             lbuildloc)
+                                             lbuildloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(ldateloc) Then
 
@@ -534,7 +534,7 @@ Partial Public Class Form1
         Try
             bstrap.cs("Downloading Latest Version now...")
             My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/" & latestbuild & "/talnevia.exe",
-                                         "C:\sccwgui\programs\OnlineUpdates\cgui.exe")
+                                         "C:\sccwgui\programs\OnlineUpdates\cgui.exe", "", "", False, 100000, True)
             bstrap.cs("Download complete.")
             If My.Computer.FileSystem.FileExists("C:\sccwgui\programs\OnlineUpdates\cgui.exe") Then
                 bstrap.cs("Verified.")
