@@ -223,6 +223,7 @@ Partial Public Class Form1
             ' non-numeric content throws, appopacit keeps its default of 1, and the crash dialog
             ' is shown.
             appopacit = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
+            Me.Opacity = appopacit
         Catch ex As Exception
             unsignedAppCrashLog = "An error occurred whilst loading f1ops.dll." + Environment.NewLine + "Please check your TalneVia Settings configuration is correct. Some values have been reset to default."
             UnsignedCrash()

@@ -44,7 +44,8 @@ Public Class OpenWithCGUI
     Private Sub DataGridView1_CellContentDoubleClick(
         sender As System.Object,
         e As System.Windows.Forms.DataGridViewCellEventArgs) _
-        Handles DataGridView1.CellContentDoubleClick
+        Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         If (Me.applicationpath = Nothing) _
             Then 'Please no defaults >:(
 

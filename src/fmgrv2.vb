@@ -199,7 +199,8 @@ Public Class fmgrv2
         Debug.WriteLine("cl: " & currentlocation)
     End Sub
 
-    Private Sub driview_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles driview.CellContentDoubleClick
+    Private Sub driview_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles driview.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         If driview.CurrentCell.Value = "+ Add Network Drive" Then
             Dim mndsout As New mnd
             mndsout.Show()
@@ -212,7 +213,8 @@ Public Class fmgrv2
         End If
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentDoubleClick
+    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         lastlocation = currentlocation
         currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
         TextBox1.Text = currentlocation.ToString
@@ -280,7 +282,8 @@ Public Class fmgrv2
     ''' cat.inf is read again on every double-click, so edits to it take effect without reopening
     ''' the window.
     ''' </summary>
-    Private Sub DataGridView2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellContentDoubleClick
+    Private Sub DataGridView2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim catstatus As Boolean = False
         If My.Computer.FileSystem.FileExists("C:\cgui\inf\cat.inf") Then
             TextBox3.Multiline = True

@@ -27,11 +27,18 @@ Public Class FileExplorerTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
-    ''' <summary>Double-clicks a grid row's cell as a user does.</summary>
-    Friend Shared Sub DoubleClick(grid As DataGridView, text As String)
+    ''' <summary>Double-clicks a grid row's cell as a user does, or its column header with that row selected.</summary>
+    Friend Shared Sub DoubleClick(grid As DataGridView, text As String, Optional header As Boolean = False)
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = text).Index
         grid.CurrentCell = grid.Rows(row).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        If header Then
+            ' Windows raises CellDoubleClick with row -1 for a header; Mono's OnCellDoubleClick can't.
+            Dim handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", flags).GetValue(grid), ComponentModel.EventHandlerList)
+            CType(handlers(GetType(DataGridView).GetField("CellDoubleClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)), DataGridViewCellEventHandler)(grid, New DataGridViewCellEventArgs(0, -1))
+        Else
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", flags).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+        End If
     End Sub
 
     ''' <summary>The text of a message box (Mono's MessageBoxForm keeps it in msgbox_text).</summary>
@@ -56,6 +63,37 @@ Public Class FileExplorerTests
                 explorer.OpenToolStripMenuItem.PerformClick()
                 Assert.True(Ui.WaitFor(Function() File.Exists(folder.Item("ran")), 5000))
                 Assert.Empty(Application.OpenForms.OfType(Of AppCrash)())
+            Finally
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickEntersFolderAndHeaderDoesNothing()
+        Using folder As New TestFolder()
+            Try
+                Dim docs = MakeDocs(folder)
+                ' The code enters docs & "albums\": on this host that is one folder name.
+                Directory.CreateDirectory(docs & "albums\/summer")
+                Dim explorer = Browse(docs)
+                DoubleClick(explorer.driview, "+ Add Network Drive", header:=True)
+                DoubleClick(explorer.DataGridView1, "albums", header:=True)
+                DoubleClick(explorer.DataGridView2, "run.sh", header:=True)
+                Dim stayed = False
+                Ui.WhenShown(Of OpenWithCGUI)(Sub(o)
+                                                  DoubleClick(o.DataGridView1, "[Default] Process Starter", header:=True)
+                                                  stayed = o.Visible
+                                                  o.Close()
+                                              End Sub)
+                explorer.OpenUsingToolStripMenuItem.PerformClick()
+                Assert.True(stayed)
+                Assert.Equal(docs, explorer.TextBox1.Text)
+                Assert.Empty(Application.OpenForms.OfType(Of mnd)())
+                Assert.False(Ui.WaitFor(Function() File.Exists(folder.Item("ran")), 2000))
+                DoubleClick(explorer.DataGridView1, "albums")
+                Assert.Equal(docs & "albums\", explorer.TextBox1.Text)
+                Assert.Equal({"/summer"}, Names(explorer.DataGridView1))
             Finally
                 Ui.CloseAll()
             End Try

@@ -21,6 +21,7 @@ Public Class PathsTests
                 Ui.CloseAll()
                 Dim dock = Ui.StartDock()
                 Assert.Equal(0.75, dock.appopacit)
+                Assert.Equal(0.75, dock.Opacity)
                 Assert.Empty(Application.OpenForms.OfType(Of AppCrash)())
             Finally
                 Ui.CloseAll()
