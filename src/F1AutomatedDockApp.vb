@@ -40,7 +40,7 @@ Public Class F1AutomatedDockApp
                             AppActivate(pr.Id)
                             ' 9 is the Win32 restore command, so a minimized window comes back to
                             ' its normal size after being activated.
-                            ShowWindow(p(0).MainWindowHandle.ToInt32(), 9)
+                            ShowWindow(pr.MainWindowHandle.ToInt32(), 9)
 
                         Catch ex As Exception
 

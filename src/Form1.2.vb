@@ -300,6 +300,7 @@ Partial Public Class Form1
                 Else
 
                     Try
+                        Dim present As Boolean = False
                         For Each ctl As Object In ToolStrip1.Items
                             Try
                                 ctl.show()
@@ -309,20 +310,21 @@ Partial Public Class Form1
 
                             End Try
                             If ctl.text.ToString = ie.ProcessName.ToString Then
-
-                            Else
-
-                                Dim tzsd As New ToolStripButton
-                                With tzsd
-                                    .Text = ie.ProcessName.ToString
-                                    .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
-                                    .Tag = ie.ProcessName.ToString
-                                End With
-                                ToolStrip1.Items.Add(tzsd)
-                                AddHandler tzsd.Click, AddressOf alas_click
-
+                                present = True
                             End If
                         Next
+                        If present = False Then
+
+                            Dim tzsd As New ToolStripButton
+                            With tzsd
+                                .Text = ie.ProcessName.ToString
+                                .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+                                .Tag = ie.ProcessName.ToString
+                            End With
+                            ToolStrip1.Items.Add(tzsd)
+                            AddHandler tzsd.Click, AddressOf alas_click
+
+                        End If
                     Catch ex As Exception
                     End Try
 
@@ -436,10 +438,7 @@ Partial Public Class Form1
         Try
             If showAppsOnTaskbar = True Then
                 For Each ctl As Object In ToolStrip4.Items
-                    ' This is a substring test on the comma-joined list, so a name that is part of
-                    ' an entry already there, or that spans a comma, counts as present and is not
-                    ' added.
-                    If String.Join(",", curdocks.ToArray).ToString().Contains(ctl.text.ToString()) Then
+                    If curdocks.Contains(ctl.text.ToString()) Then
 
                     Else
                         log("Adding new item...")
@@ -479,7 +478,6 @@ Partial Public Class Form1
                     If txtx.Contains(prox.ProcessName.ToString) Then
                         'Do nothing
                     Else
-                        ' Unlike the check above, this is an exact match on a whole list entry.
                         If curdocks.Contains(prox.ProcessName.ToString) Then 'Check if its already in the taskbar.
                             'Do nothing
                         Else

@@ -14,15 +14,15 @@ Partial Public Class Form1
             Try
                 Process.Start(FileIO.SpecialDirectories.Desktop & "\noidea.exe")
             Catch ex As Exception
-                UnsignedCrash()
                 unsignedAppCrashLog = ex.Message.ToString
+                UnsignedCrash()
             End Try
         ElseIf My.Computer.FileSystem.FileExists("c:\core2talnevia\noidea.exe") Then
             Try
                 Process.Start("c:\core2talnevia\noidea.exe")
             Catch ex As Exception
-                UnsignedCrash()
                 unsignedAppCrashLog = ex.Message.ToString
+                UnsignedCrash()
             End Try
         Else
             If disableIE = True Then
@@ -378,9 +378,9 @@ Partial Public Class Form1
         If check4updates() = True Then
             bstrap.cs("[AUP] Update Available! Showing notification icon now.")
             OngoingThing.log("[AUP] Update Available! Showing notification icon now.")
-            UpdateAvailable.Visible = True
+            Me.Invoke(New MethodInvoker(Sub() UpdateAvailable.Visible = True))
         Else
-            UpdateAvailable.Visible = False
+            Me.Invoke(New MethodInvoker(Sub() UpdateAvailable.Visible = False))
         End If
         bstrap.cs("Init Threaded update // Ending now...")
         OngoingThing.log("Init Threaded update // Ending now...")
@@ -477,7 +477,7 @@ Partial Public Class Form1
             Try
 
 
-                My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/cguiaupd32/v1.0.0/11042020/0154/CGUIAUPD32.exe",
+                My.Computer.Network.DownloadFile("https://downloads.example/instadl/ai/cgui/cguiaupd32/v1.0.0/11042020/0154/CGUIAUPD32.exe",
                                            "c:\sccwgui\programs\OnlineUpdates\CGUIAUPD32.exe")
             Catch ex As Exception
 
@@ -486,7 +486,7 @@ Partial Public Class Form1
 
 
         Try
-            My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/latest.txt",
+            My.Computer.Network.DownloadFile("https://downloads.example/instadl/ai/cgui/infdev/latest.txt",
                                              lverloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(lverloc) Then
@@ -502,7 +502,7 @@ Partial Public Class Form1
 
     Public Sub GetLatestDate()
         Try
-            My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/latest.txt",
+            My.Computer.Network.DownloadFile("https://downloads.example/instadl/ai/cgui/infdev/" & latestversion & "/latest.txt",
                                              ldateloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(ldateloc) Then
@@ -517,7 +517,7 @@ Partial Public Class Form1
 
     Public Sub getlatestbuild()
         Try
-            My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/latest.txt",
+            My.Computer.Network.DownloadFile("https://downloads.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/latest.txt",
                                              lbuildloc, "", "", False, 100000, True)
 
             If My.Computer.FileSystem.FileExists(ldateloc) Then
@@ -533,7 +533,7 @@ Partial Public Class Form1
     Public Sub DownloadLatestVersion()
         Try
             bstrap.cs("Downloading Latest Version now...")
-            My.Computer.Network.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/" & latestbuild & "/talnevia.exe",
+            My.Computer.Network.DownloadFile("https://downloads.example/instadl/ai/cgui/infdev/" & latestversion & "/" & latestdate & "/" & latestbuild & "/talnevia.exe",
                                          "C:\sccwgui\programs\OnlineUpdates\cgui.exe", "", "", False, 100000, True)
             bstrap.cs("Download complete.")
             If My.Computer.FileSystem.FileExists("C:\sccwgui\programs\OnlineUpdates\cgui.exe") Then

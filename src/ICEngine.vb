@@ -323,8 +323,7 @@ Module ICEngine
     End Function
     Public Function TestPing(ByVal IPAddressOrHostname As String) As Object
         Try
-            My.Computer.Network.Ping(IPAddressOrHostname)
-            Return True
+            Return My.Computer.Network.Ping(IPAddressOrHostname)
         Catch ex As Exception
             Return False
         End Try

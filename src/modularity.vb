@@ -100,7 +100,7 @@ Module modularity
         modulog("lowDLL", "Attempt to load: " & fname & Environment.NewLine & ref & ".Class1")
         If bypasshash = True Then
             modulog("lowDLL", "Loading the following application: " & ref & Environment.NewLine & "located @ " & fname)
-            loadwDLL(fname, ref)
+            Return loadwDLL(fname, ref)
         Else
         End If
         Return True

@@ -43,6 +43,27 @@ Public Class AppMonitorTests
     End Sub
 
     <Fact>
+    Public Sub StartWithTheMonitorOnAddsOneButtonForAProgramRunningTwice()
+        Using folder As New TestFolder()
+            Dim exe = folder.Item("talnevia-test-" & Guid.NewGuid().ToString("N"))
+            File.Copy("/bin/sleep", exe)
+            Dim programs = {1, 2}.Select(Function(i) Process.Start(New ProcessStartInfo(exe, "60") With {.UseShellExecute = False})).ToList()
+            Dim name = IO.Path.GetFileName(exe)
+            Try
+                File.WriteAllText(folder.Item("C:\melsatix\CGSYSPROC.gui"), "")
+                MyProject.Forms.Form1.showAppsOnTaskbar = True
+                Dim dock = Ui.StartDock()
+                Assert.Equal(1, dock.ToolStrip1.Items.Cast(Of ToolStripItem)().Count(Function(i) i.Text = name))
+            Finally
+                For Each program In programs
+                    If Not program.HasExited Then program.Kill()
+                Next
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettingsSliderTurnsMonitorOnAndItsPromptTurnsItOff()
         Using folder As New TestFolder()
             Try

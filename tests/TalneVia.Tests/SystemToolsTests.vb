@@ -59,6 +59,21 @@ Public Class SystemToolsTests
     End Sub
 
     <Fact>
+    Public Sub TestPingIsFalseForAHostThatDoesNotAnswer()
+        Assert.False(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("UPDATES_NETNS")), "run inside stubs/updates-netns.sh (tests/run.sh does)")
+        ' Only this test's network namespace stops answering pings, and only for this test.
+        Const ignore = "/proc/sys/net/ipv4/icmp_echo_ignore_all"
+        Dim before = File.ReadAllText(ignore)
+        Assert.True(ICEngine.TestPing("127.0.0.1"))
+        File.WriteAllText(ignore, "1")
+        Try
+            Assert.False(ICEngine.TestPing("127.0.0.1"))
+        Finally
+            File.WriteAllText(ignore, before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AceyYesWritesItsMarkerAndNoDoesNot()
         Using folder As New TestFolder()
             Try

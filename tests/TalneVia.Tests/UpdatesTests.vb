@@ -46,6 +46,13 @@ Public Class UpdatesTests
             If talnevia Is Nothing Then File.WriteAllText(exe, "another build") Else File.Copy(talnevia, exe, True)
         End Sub
 
+        ''' <summary>Stops the stand-in and returns the requests it answered, one a line.</summary>
+        Function Requests() As String
+            If Not server.HasExited Then server.Kill()
+            server.WaitForExit()
+            Return server.StandardOutput.ReadToEnd()
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             If server IsNot Nothing Then
                 If Not server.HasExited Then server.Kill()
@@ -103,6 +110,26 @@ Public Class UpdatesTests
                 File.Delete(folder.Item("c:\sccwgui\programs\OnlineUpdates\CGUIAUPD32.exe"))
                 w.Button1.PerformClick()
                 Assert.StartsWith("Unable to start the updater", w.Label3.Text)
+            Finally
+                Ui.CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticServiceFetchesOverHttpsAndShowsTheIconOnTheDocksThread()
+        Using folder As New TestFolder(), server As New StandIn()
+            Try
+                Dim dock = Ui.StartDock()
+                File.WriteAllText(folder.Item("c:\sccwgui\programs\AutomaticUpdates\policy.cgui"), "DisableChecker=false")
+                Dim shownOn = -1
+                AddHandler dock.UpdateAvailable.VisibleChanged, Sub() shownOn = Threading.Thread.CurrentThread.ManagedThreadId
+                dock.AutoUpdateCheck.Start()
+                Assert.True(Ui.WaitFor(Function() shownOn <> -1, 60000), "the update icon was not shown")
+                Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, shownOn)
+                Dim requests = server.Requests()
+                Assert.Contains("https://downloads.example GET /instadl/ai/cgui/infdev/1.2/01022021/0042/talnevia.exe", requests)
+                Assert.DoesNotContain(" http://", requests)
             Finally
                 Ui.CloseAll()
             End Try
