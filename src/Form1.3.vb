@@ -575,6 +575,7 @@ Partial Public Class Form1
         End Try
 
         If HashOne = Nothing Then
+            Exit Sub
         End If
         If HashTwo = Nothing Then
         End If
