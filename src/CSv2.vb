@@ -25,7 +25,7 @@ Public Class CSv2
         TabControl1.SelectedTab = talneviasettingspage
     End Sub
 
-    Private Sub talneviasettingspage_Click(sender As Object, e As EventArgs) Handles talneviasettingspage.Click
+    Private Sub talneviasettingspage_Enter(sender As Object, e As EventArgs) Handles talneviasettingspage.Enter
         'uninstall is not already written in, lol, so remove that option and the automatic updater is disabled.
         Button7.Enabled = False
         Button10.Enabled = False

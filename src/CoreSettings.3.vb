@@ -75,7 +75,7 @@ Partial Public Class CoreSettings
 
         Next
         ICEngine.log(logname & "Complete. Verifying OS compatibility.")
-        Dim nosupportedos As String = "2012,2012r2,2016,2019,Microsoft Windows Server Standard,"
+        Dim nosupportedos As String = "2012,2012r2,2016,2019,Microsoft Windows Server Standard"
         Dim nossa() As String = nosupportedos.Split(","c)
         ' swb becomes 1 when any list entry occurs in the OS caption. The Contains comparison is
         ' case-sensitive.
@@ -196,7 +196,7 @@ Partial Public Class CoreSettings
 
 
         cs("Checking network connectivity...")
-        ' Either ping result shows "Internet". Only an exception from Ping shows "Not Connected".
+        ' Only a reply shows "Internet". No reply, or an exception from Ping, shows "Not Connected".
         If My.Computer.Network.IsAvailable = True Then
             Try
                 If My.Computer.Network.Ping("www.google.com") = True Then
@@ -207,7 +207,7 @@ Partial Public Class CoreSettings
                     End Try
                 Else
                     Try
-                        connectionstatus.Text = "Internet"
+                        connectionstatus.Text = "Not Connected"
                     Catch ex As Exception
 
                     End Try

@@ -11,7 +11,7 @@ Partial Public Class CoreSettings
                     ' Process.Start returns without waiting, so the success box can appear before
                     ' REG has finished. The value goes under HKCU, so it applies only to the
                     ' current user.
-                    My.Computer.FileSystem.WriteAllText("c:\sccwgui\updsecpol.bat", Environment.NewLine & "@echo off" & Environment.NewLine & "echo Please wait while updating security policy..." & Environment.NewLine & "REG add HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\Attachments /v ScanWithAntiVirus /t REG_DWORD /d 3 /f" & Environment.NewLine, False)
+                    My.Computer.FileSystem.WriteAllText("c:\sccwgui\updsecpol.bat", Environment.NewLine & "@echo off" & Environment.NewLine & "echo Please wait while updating security policy..." & Environment.NewLine & "REG add HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\Attachments /v ScanWithAntiVirus /t REG_DWORD /d 2 /f" & Environment.NewLine, False)
                     Process.Start("c:\sccwgui\updsecpol.bat")
                 Case Is = 1
                     My.Computer.FileSystem.WriteAllText("c:\sccwgui\updsecpol.bat", Environment.NewLine & "@echo off" & Environment.NewLine & "echo Please wait while updating security policy..." & Environment.NewLine & "REG add HKCU\Software\Microsoft\Windows\CurrentVersion\Policies\Attachments /v ScanWithAntiVirus /t REG_DWORD /d 1 /f" & Environment.NewLine, False)
@@ -140,11 +140,10 @@ Partial Public Class CoreSettings
         PCSpecs.AppendText(Environment.NewLine & "Memory       : " & ramp.ToString & "MB")
         PCSpecs.AppendText(Environment.NewLine & "OS           : " & psr2)
         PCSpecs.AppendText(Environment.NewLine & "Screen Res.  : " & GetScreenResolution())
-        ' A failed lookup or unavailable network makes Ping throw, and that case is reported as
-        ' "No internet".
+        ' No reply, a failed lookup or an unavailable network is reported as "No internet".
         Try
             log("[GetSpecs] Testing Internet Access...")
-            My.Computer.Network.Ping("www.google.com")
+            If Not My.Computer.Network.Ping("www.google.com") Then Throw New TimeoutException()
             log("[GetSpecs] Testing Internet Access...Complete.")
             PCSpecs.AppendText(Environment.NewLine & "Internet     : Connected")
         Catch ex As Exception
@@ -161,14 +160,14 @@ Partial Public Class CoreSettings
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         Try
             ' Ping returns False on no reply. An empty or unresolvable address throws instead, and
-            ' that is swallowed with nothing written to TextBox7.
+            ' that is reported with its message.
             If My.Computer.Network.Ping(ip2ping.Text) Then
                 TextBox7.AppendText(Environment.NewLine & "Ping successful.")
             Else
                 TextBox7.AppendText(Environment.NewLine & "Ping failed.")
             End If
         Catch ex As Exception
-
+            TextBox7.AppendText(Environment.NewLine & "Ping failed. " & ex.Message)
         End Try
     End Sub
 
@@ -186,8 +185,7 @@ Partial Public Class CoreSettings
                 My.Computer.Network.Ping("localhost")
                 icon_network.BackColor = Color.DodgerBlue
                 Try
-                    My.Computer.Network.Ping("www.google.co.uk")
-                    icon_internet.BackColor = Color.DodgerBlue
+                    icon_internet.BackColor = If(My.Computer.Network.Ping("www.google.co.uk"), Color.DodgerBlue, Color.Crimson)
                 Catch ex As Exception
                     icon_internet.BackColor = Color.Crimson
                 End Try
@@ -246,9 +244,9 @@ Partial Public Class CoreSettings
                 Process.Start("netsh", "advfirewall firewall add rule name=""Remote Desktop Protocol"" dir=out action=allow protocol=TCP localport=3389")
                 TextBox5.AppendText(Environment.NewLine & "[>] Enabling: Part 2 of 3 complete...")
                 TextBox5.AppendText(Environment.NewLine & "[>] Updating registry entries...")
-                ' The values are passed as strings, so SetValue stores them as REG_SZ.
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Terminal Server", "fDenyTSConnections", "0")
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Terminal Server", "AllowRemoteRPC", "1")
+                ' The values are passed as Integers, so SetValue stores them as REG_DWORD.
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Terminal Server", "fDenyTSConnections", 0)
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Terminal Server", "AllowRemoteRPC", 1)
                 TextBox5.AppendText(Environment.NewLine & "[>] Enabling: Part 3 of 3 complete...")
                 TextBox5.AppendText(Environment.NewLine & "[i] Setup Complete")
                 MsgBox("[i] Setup passed. Please try remote connecting in now.")

@@ -21,7 +21,7 @@ Partial Public Class CoreSettings
                 OngoingThing.log(prfx$ + "Getting disk information for disk " & NumberOfDrives & "(" & NumberOfDrives - 1 & ")...")
 
                 DriveName$ = NumberOfDrives & " (" & NumberOfDrives - 1 & ")"
-                If d.VolumeLabel = Nothing Then 'Check if the Volume Label doesn't exist
+                If Not d.IsReady OrElse d.VolumeLabel = Nothing Then 'Check if the drive isn't ready or the Volume Label doesn't exist
                     DrvLabl$ = "Not Set"
                 Else 'If the Volume Label does exist
                     DrvLabl$ = d.VolumeLabel.ToString 'Set Drive Label to the Drive Label
@@ -37,6 +37,7 @@ Partial Public Class CoreSettings
                     cmsize = cmsize / 1024
                     tmsize = tmsize / 1024
                 Catch ex As Exception
+                    cmsize = 0 : tmsize = 0
                     OngoingThing.log(prfx$ + "Error caught. " + ex.Message.ToString + "! Please report this to the developers.")
                 End Try
 
@@ -166,7 +167,7 @@ Partial Public Class CoreSettings
                 Dim internetPings() As String = {"8.8.8.8", "8.8.4.4", "1.1.1.1"} : Dim successPings As Integer = 0
                 For internetTest As Integer = 0 To internetPings.Length - 1
                     Try
-                        My.Computer.Network.Ping(internetPings(internetTest))
+                        If Not My.Computer.Network.Ping(internetPings(internetTest)) Then Throw New TimeoutException()
                         successPings = 1
                         OngoingThing.log("[CoreSettings] [GLV] Successful ping for internet connection test: " + internetPings(internetTest).ToString)
                     Catch ex As Exception

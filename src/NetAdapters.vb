@@ -106,22 +106,22 @@ Public Class NetAdapters
                     spd = "40.0 Gbps"
                 End If
                 Debug.WriteLine("[NetAdapters] Getting address...")
-                ' An adapter with no unicast address is listed with an empty address.
+                ' An adapter with no IPv4 address is listed with an empty address.
                 Dim addr As String = ""
                 Debug.WriteLine("[NetAdapters] Gathering IP information...")
                 Dim details As UnicastIPAddressInformationCollection = sp.GetIPProperties.UnicastAddresses
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")
-                ' Each entry either overwrites or clears addr, so the last entry in the collection
-                ' decides what is shown.
+                ' IPv6 entries are skipped and each other entry overwrites addr, so the last IPv4
+                ' address in the collection is shown.
                 For Each v6 In details
                     Debug.WriteLine("[NetAdapters] Checking adapter...")
-                    If v6.ToString.Contains(":") Then
-                        addr = Nothing
-                    ElseIf v6.ToString.Contains("::") Then
-                        addr = Nothing
-                    ElseIf v6.ToString.Contains("fe80") Then
-                        addr = Nothing
-                    ElseIf v6.ToString.Contains("fe80::5efe:") Then
+                    If v6.Address.ToString.Contains(":") Then
+                        Continue For
+                    ElseIf v6.Address.ToString.Contains("::") Then
+                        Continue For
+                    ElseIf v6.Address.ToString.Contains("fe80") Then
+                        Continue For
+                    ElseIf v6.Address.ToString.Contains("fe80::5efe:") Then
                         Continue For
                     Else
                         addr = v6.Address.ToString
@@ -187,6 +187,7 @@ Public Class NetAdapters
             Dim cash As New AppCrash
             cash.Tag = "Network Adapters"
             cash.TextBox1.Text = cash.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message.ToString
+            cash.Show()
         End Try
     End Sub
 

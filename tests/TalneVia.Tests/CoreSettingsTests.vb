@@ -52,6 +52,8 @@ Public Class CoreSettingsTests
                 Dim adapters = Wmi("Win32_VideoController", "name")
                 Assert.Equal(String.Join("", {"Currently installed display adapters"}.Concat(adapters).Select(Function(a) Environment.NewLine & a)).Substring(Environment.NewLine.Length), settings.disapt.Text)
                 Assert.Equal(Wmi("Win32_OperatingSystem", "name").Last().Split("|"c)(0), settings.TextBox1.Text)
+                ' This OS is none of the listed Windows Server editions, so setres's error box is shown.
+                Assert.True(settings.GroupBox5.Visible)
                 ' setres is looked for before the width and height are read.
                 settings.resSetW.Text = "wide"
                 Dim said As String = Nothing
@@ -72,11 +74,11 @@ Public Class CoreSettingsTests
                 settings.ip2ping.Text = "127.0.0.1"
                 settings.Button6.PerformClick()
                 Assert.EndsWith(Environment.NewLine & "Ping successful.", settings.TextBox7.Text)
-                ' A name that doesn't resolve adds no line.
+                ' A name that doesn't resolve is reported as a failed ping.
                 Dim before = settings.TextBox7.Text
                 settings.ip2ping.Text = "no-such-host.invalid"
                 settings.Button6.PerformClick()
-                Assert.Equal(before, settings.TextBox7.Text)
+                Assert.StartsWith(before & Environment.NewLine & "Ping failed. ", settings.TextBox7.Text)
                 ' This computer and the local network (localhost) answer; the internet doesn't, here.
                 settings.Button8.PerformClick()
                 Assert.Equal({Drawing.Color.DodgerBlue, Drawing.Color.DodgerBlue, Drawing.Color.Crimson}, {settings.icon_ypc.BackColor, settings.icon_network.BackColor, settings.icon_internet.BackColor})
@@ -138,6 +140,10 @@ Public Class CoreSettingsTests
                 settings.TrackBar3.Value = 1
                 settings.Button47.PerformClick()
                 Assert.Contains("/v ScanWithAntiVirus /t REG_DWORD /d 1 /f", File.ReadAllText(folder.Item("c:\sccwgui\updsecpol.bat")))
+                ' The recommended default (the bottom) is 2, the value load puts at 0.
+                settings.TrackBar3.Value = 0
+                settings.Button47.PerformClick()
+                Assert.Contains("/v ScanWithAntiVirus /t REG_DWORD /d 2 /f", File.ReadAllText(folder.Item("c:\sccwgui\updsecpol.bat")))
                 ' Running the batch file needs Windows: its failure is reported.
                 Assert.Contains(Application.OpenForms.OfType(Of AppCrash)(), Function(c) CStr(c.Tag) = "Modify Security Settings")
                 settings.TabControl1.SelectedTab = settings.TabPage13
@@ -166,6 +172,8 @@ Public Class CoreSettingsTests
                 For Each page In pages
                     page.Item1.PerformClick()
                     Assert.Same(page.Item2, v2.TabControl1.SelectedTab)
+                    ' Uninstall and the automatic updater aren't there: the TalneVia page shows them disabled.
+                    If page.Item2 Is v2.talneviasettingspage Then Assert.False(v2.Button7.Enabled OrElse v2.Button10.Enabled)
                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v2.PictureBox1, {EventArgs.Empty})
                     Assert.Same(v2.SettingsHomeScreen, v2.TabControl1.SelectedTab)
                 Next
