@@ -75,10 +75,11 @@ Partial Public Class CoreSettings
 
         Next
         ICEngine.log(logname & "Complete. Verifying OS compatibility.")
-        Dim nosupportedos As String = "2012,2012r2,2016,2019,Microsoft Windows Server Standard"
+        Dim nosupportedos As String = "2012,2012r2,2016,2019,Microsoft Windows Server Standard,"
         Dim nossa() As String = nosupportedos.Split(","c)
         ' swb becomes 1 when any list entry occurs in the OS caption. The Contains comparison is
-        ' case-sensitive.
+        ' case-sensitive. The trailing comma gives an empty entry, which every caption contains,
+        ' so the resolution group is shown on every OS.
         Dim swb As Integer = 0
         For Each ter As String In nossa
             If TextBox1.Text.Contains(ter) Then

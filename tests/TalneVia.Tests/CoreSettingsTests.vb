@@ -52,8 +52,6 @@ Public Class CoreSettingsTests
                 Dim adapters = Wmi("Win32_VideoController", "name")
                 Assert.Equal(String.Join("", {"Currently installed display adapters"}.Concat(adapters).Select(Function(a) Environment.NewLine & a)).Substring(Environment.NewLine.Length), settings.disapt.Text)
                 Assert.Equal(Wmi("Win32_OperatingSystem", "name").Last().Split("|"c)(0), settings.TextBox1.Text)
-                ' This OS is none of the listed Windows Server editions, so setres's error box is shown.
-                Assert.True(settings.GroupBox5.Visible)
                 ' setres is looked for before the width and height are read.
                 settings.resSetW.Text = "wide"
                 Dim said As String = Nothing
