@@ -78,20 +78,23 @@ Public Class tasklistz
         UoProc.Rows.Clear()
         Log("[tasklistz] SSReload: Checking processiz...")
         For Each p In Process.GetProcesses()
-            If SysProcFound = True Then
-                ' Contains works on the whole file text, so any substring counts as a match. A
-                ' process named "svc" is treated as a system process if the file holds "svchost".
-                Dim theList As String = My.Computer.FileSystem.ReadAllText("c:\cgui\CGSYSPROC.gui")
-                If theList.ToLower.Contains(p.ProcessName.ToString.ToLower) Then
+            Try
+                If SysProcFound = True Then
+                    ' The file holds one process name a line, and only a whole line counts as a match.
+                    Dim theList As String = My.Computer.FileSystem.ReadAllText("c:\cgui\CGSYSPROC.gui")
+                    If theList.ToLower.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Contains(p.ProcessName.ToString.ToLower) Then
+                    Else
+                        ' Rows are inserted at the top, so the grids are sorted afterwards rather than
+                        ' relying on insertion order.
+                        UoProc.Rows.Insert(0, p.ProcessName.ToString, p.Id.ToString)
+                    End If
                 Else
-                    ' Rows are inserted at the top, so the grids are sorted afterwards rather than
-                    ' relying on insertion order.
-                    UoProc.Rows.Insert(0, p.ProcessName.ToString, p.Id.ToString)
                 End If
-            Else
-            End If
-            DataGridView1.Rows.Insert(0, p.ProcessName.ToString, p.Id.ToString)
-            procz = procz + 1
+                DataGridView1.Rows.Insert(0, p.ProcessName.ToString, p.Id.ToString)
+                procz = procz + 1
+            Catch ex As InvalidOperationException
+                ' The process ended after the list was taken, so it is left out.
+            End Try
         Next
         Log("[tasklistz] SSReload: Updated. Setting proccount")
         DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -240,6 +243,7 @@ Public Class tasklistz
                 ' the recursive call.
                 My.Computer.FileSystem.WriteAllText("c:\cgui\inf\tasklistz.dll", "AOT=false" + Environment.NewLine + "uXPm=false", False)
                 taskzinit()
+                Return
             Catch exception As Exception
                 unsignedAppCrashLog = exception.Message.ToString
                 unsignedCrash()
@@ -393,7 +397,7 @@ Public Class tasklistz
             Else
                 frb.Stop()
                 Dim act As New AppCrash
-                act.Label1.Text.Replace("APPNAME", "Task Manager")
+                act.Label1.Text = act.Label1.Text.Replace("APPNAME", "Task Manager")
                 act.TextBox1.AppendText(Environment.NewLine & ex.Message.ToString & Environment.NewLine & "Task manager will continue to work with limited functionality.")
                 act.ShowDialog()
             End If
@@ -443,10 +447,10 @@ Public Class tasklistz
                     Case "Thread was being aborted.".ToLower
                     Case Else
                         Dim act As New AppCrash
-                        act.Label1.Text.Replace("APPNAME", "Task Manager")
+                        act.Label1.Text = act.Label1.Text.Replace("APPNAME", "Task Manager")
                         act.TextBox1.AppendText(Environment.NewLine & exw.Message.ToString)
                         act.ShowDialog()
-                        Me.Close()
+                        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 End Select
 
             End Try
@@ -519,7 +523,7 @@ Public Class tasklistz
         Try
             ' This removes the button this form added to the shared Form1 strip.
             Form1.ToolStrip2.Items.Remove(alas)
-            thread.Suspend()
+            thread.Abort()
             frb.Stop()
         Catch
 

@@ -58,7 +58,12 @@ Public Class taskzchooseact
 
 
                 For Each sp As Process In Process.GetProcessesByName(CStr(Me.Tag))
-                    sp.Kill()
+                    ' One instance that cannot be ended is reported, and the rest are still ended.
+                    Try
+                        sp.Kill()
+                    Catch ex As Exception
+                        MsgBox("Unable to end " & sp.ProcessName & " (" & sp.Id & "): " & ex.Message.ToString, MsgBoxStyle.Critical)
+                    End Try
                 Next
 
             Catch ex As Exception
@@ -86,7 +91,7 @@ Public Class taskzchooseact
 
                         ' Nine is SW_RESTORE, so a minimized window is restored as well as
                         ' activated.
-                        ShowWindow(ps(0).MainWindowHandle.ToInt32(), 9)
+                        ShowWindow(sp.MainWindowHandle.ToInt32(), 9)
 
                     Catch ex As Exception
 

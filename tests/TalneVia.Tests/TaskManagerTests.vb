@@ -29,9 +29,12 @@ Public Class TaskManagerTests
         Return tm
     End Function
 
+    Private Shared Function Worker(tm As tasklistz) As Threading.Thread
+        Return CType(GetType(tasklistz).GetField("thread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tm), Threading.Thread)
+    End Function
+
     Private Shared Sub EndWorker(tm As tasklistz)
-        Dim worker = CType(GetType(tasklistz).GetField("thread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tm), Threading.Thread)
-        Assert.True(worker.Join(5000))
+        Assert.True(Worker(tm).Join(5000))
         errorSTRs.IsWineSystem = False
     End Sub
 
@@ -140,6 +143,26 @@ Public Class TaskManagerTests
             Finally
                 If Not killed.HasExited Then killed.Kill()
                 If Not closed.HasExited Then closed.Kill()
+                CloseAll()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Outside WINE mode the CPU-speed worker loops (WinMgmts: fails here) until its window closes.</summary>
+    <Fact>
+    Public Sub ClosingEndsTheCpuSpeedWorker()
+        Using folder As New TestFolder()
+            Dim tm As tasklistz = Nothing
+            Try
+                File.WriteAllText(folder.Item("c:\cgui\CGSYSPROC.gui"), "init")
+                Ui.StartDock().ToolStripMenuItem10.PerformClick()
+                tm = Application.OpenForms.OfType(Of tasklistz)().Single()
+                Assert.True(Worker(tm).IsAlive)
+                tm.Close()
+                Assert.True(Worker(tm).Join(5000))
+            Finally
+                ' A worker left running must not keep the test run from ending.
+                If tm IsNot Nothing AndAlso Worker(tm).IsAlive Then Worker(tm).IsBackground = True
                 CloseAll()
             End Try
         End Using
