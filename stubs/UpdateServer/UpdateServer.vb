@@ -1,5 +1,5 @@
-' Stand-in for TalneVia's update servers (updates.example over HTTP, downloads.example over
-' HTTPS). Serves the files of a folder under /instadl/ai/cgui/ on ports 80 and 443:
+' Stand-in for TalneVia's update server (downloads.example over HTTPS; plain HTTP, as
+' updates.example, only shows that nothing asks there any more). Serves the files of a folder under /instadl/ai/cgui/ on ports 80 and 443:
 '   infdev/latest.txt                                  the latest version
 '   infdev/<version>/latest.txt                        its date
 '   infdev/<version>/<date>/latest.txt                 its build
