@@ -89,8 +89,8 @@ Public Class OpenWithCGUI
 
     Public Sub defaultproclaunch()
         Try
-            ' The selected row's text is the program to run and the file path is its argument.
-            System.Diagnostics.Process.Start(DataGridView1.CurrentCell.Value.ToString, applicationpath)
+            ' The selected row's text is the program to run and the file path, quoted, is its argument.
+            System.Diagnostics.Process.Start(DataGridView1.CurrentCell.Value.ToString, """" & applicationpath & """")
             Me.Close()
         Catch exception As Exception
             Me.callowcg_error("DPL", exception.Message.ToString)
@@ -98,11 +98,12 @@ Public Class OpenWithCGUI
     End Sub
 
     ''' <summary>
-    ''' Never throws; returns False after reporting the failure.
+    ''' Never throws; returns False after reporting the failure. appargs, a file path, is passed
+    ''' quoted as one argument.
     ''' </summary>
     Public Function startproc(ByVal appath As String, ByVal appargs As String)
         Try
-            System.Diagnostics.Process.Start(appath, appargs)
+            System.Diagnostics.Process.Start(appath, If(appargs Is Nothing, Nothing, """" & appargs & """"))
             Return True
         Catch exception As Exception
             Me.callowcg_error("OWCG-->SP", exception.Message.ToString)
@@ -139,7 +140,7 @@ Public Class OpenWithCGUI
                 Catch ex As Exception
                     ICEngine.log("[OpenWithCGUI] Error adding. Trying a secondary method to resolve this.")
                     Try
-                        addObj(fname(x - 1)).ToString()
+                        addObj(fname(x)).ToString()
                         ICEngine.log("[OpenWithCGUI] No idea why this fixes it but it does. Sad.")
                     Catch ex2 As Exception
                         Form1.unsignedAppCrashLog = "Attempt 1: " & ex.Message.ToString() & Environment.NewLine _

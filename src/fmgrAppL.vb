@@ -57,6 +57,7 @@ Public Class fmgrAppL
                 MsgBox("Unable to start the application.")
             End Try
         Catch myex As Exception
+            MsgBox("Unable to start the application.")
         End Try
     End Sub
 

@@ -222,9 +222,7 @@ Public Class fmgrv2
     End Sub
 
     ''' <summary>
-    ''' Back. The new location is lastlocation followed by the folder selected in DataGridView1 and
-    ''' a "\". If no cell is selected, both attempts throw and the new location is lastlocation
-    ''' alone.
+    ''' Back. The new location is lastlocation.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Button1 is the "Back" button
@@ -232,15 +230,6 @@ Public Class fmgrv2
         'This is the weird one.
         Dim currm1 = currentlocation
         currentlocation = lastlocation
-        Try
-            currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
-        Catch ex As Exception
-            Try
-                currentlocation = currentlocation & DataGridView1.CurrentCell.Value
-            Catch ex2 As Exception
-
-            End Try
-        End Try
         Debug.WriteLine(currm1)
         ' The location left behind becomes lastlocation, so pressing again goes back to it.
         lastlocation = currm1
@@ -258,8 +247,10 @@ Public Class fmgrv2
         'The big bad button that "runs" the textbox string
         If My.Computer.FileSystem.DirectoryExists(TextBox1.Text) Then
             lastlocation = currentlocation
-            ' The typed text is used as is. Later joins assume it ends with "\".
+            ' Later joins assume it ends with a separator, so one is added when the typed text
+            ' lacks it.
             currentlocation = TextBox1.Text.ToString
+            If Not currentlocation.EndsWith("\") AndAlso Not currentlocation.EndsWith("/") Then currentlocation &= IO.Path.DirectorySeparatorChar
             superreload2()
         Else
             If My.Computer.FileSystem.FileExists(TextBox1.Text) Then
@@ -316,10 +307,9 @@ Public Class fmgrv2
                     Catch ex As Exception
                         Dim OpenWithCGUI As New OpenWithCGUI
                         OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                        ' When the shell can't start the file, the last three characters of the
-                        ' name become the type: "notes.txt" gives "txt". A name shorter than three
-                        ' characters makes Substring throw.
-                        OpenWithCGUI.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                        ' When the shell can't start the file, its extension becomes the type:
+                        ' "notes.txt" gives "txt".
+                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
                         OpenWithCGUI.ShowDialog()
                     End Try
                 Else
@@ -338,7 +328,7 @@ Public Class fmgrv2
                     Catch
                         Dim OpenWithCGUI As New OpenWithCGUI
                         OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                        OpenWithCGUI.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
                         OpenWithCGUI.ShowDialog()
                     End Try
                 Else
@@ -352,7 +342,7 @@ Public Class fmgrv2
                 Catch
                     Dim OpenWithCGUI As New OpenWithCGUI
                     OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                    OpenWithCGUI.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+                    OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
                     OpenWithCGUI.ShowDialog()
                 End Try
             End If
@@ -473,8 +463,8 @@ Public Class fmgrv2
 
     ''' <summary>
     ''' A name of "declined" means the dialog was cancelled. The first attempt adds a "\" between
-    ''' TextBox1 and the name and the second joins them directly. If both fail, the message shows
-    ''' the first attempt's error.
+    ''' currentlocation and the name and the second joins them directly. If both fail, the message
+    ''' shows the first attempt's error.
     ''' </summary>
     Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
         Dim nfdir As New fmgrv2_newdir
@@ -483,11 +473,11 @@ Public Class fmgrv2
 
         Else
             Try
-                My.Computer.FileSystem.CreateDirectory(TextBox1.Text & "\" & nfdir.gotnm)
+                My.Computer.FileSystem.CreateDirectory(currentlocation & "\" & nfdir.gotnm)
                 superreload2()
             Catch ex As Exception
                 Try
-                    My.Computer.FileSystem.CreateDirectory(TextBox1.Text & nfdir.gotnm)
+                    My.Computer.FileSystem.CreateDirectory(currentlocation & nfdir.gotnm)
                     superreload2()
                 Catch ex2 As Exception
                     Dim resultBox As New successbox
@@ -500,9 +490,8 @@ Public Class fmgrv2
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Try
-            ' The path comes from TextBox1.Text, not currentlocation. Text typed into the box but
-            ' not applied changes which file is opened.
-            Process.Start(TextBox1.Text & DataGridView2.CurrentCell.Value.ToString)
+            ' The path comes from currentlocation, the listed folder, not from text typed into the box.
+            Process.Start(currentlocation & DataGridView2.CurrentCell.Value.ToString)
         Catch ex As NullReferenceException
             OngoingThing.log("[" & Me.Text & "] ERROR! Nothing to select. NRE encountered, this can't be good.")
             Return
@@ -516,7 +505,7 @@ Public Class fmgrv2
         Try
             Dim OpenWithCGUI As New OpenWithCGUI
             OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-            OpenWithCGUI.ApplicationType = DataGridView2.CurrentCell.Value.ToString.Substring(DataGridView2.CurrentCell.Value.ToString.Length - 3)
+            OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
             OpenWithCGUI.ShowDialog()
         Catch ex As Exception
 
@@ -547,8 +536,8 @@ Public Class fmgrv2
         Else
             Try
                 ' RenameFile takes a new name only, not a path. The source path is built from
-                ' TextBox1.Text.
-                My.Computer.FileSystem.RenameFile(TextBox1.Text & DataGridView2.CurrentCell.Value.ToString, xrenm.gotnm)
+                ' currentlocation.
+                My.Computer.FileSystem.RenameFile(currentlocation & DataGridView2.CurrentCell.Value.ToString, xrenm.gotnm)
                 superreload2()
             Catch ex As Exception
                 Dim resultBox As New successbox
@@ -561,14 +550,14 @@ Public Class fmgrv2
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
         Dim deldox As New fmgrv2_df
         ' The full path is added to the dialog's own text.
-        deldox.Label2.Text = deldox.Label2.Text & Environment.NewLine & TextBox1.Text & DataGridView2.CurrentCell.Value.ToString
+        deldox.Label2.Text = deldox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
         deldox.ShowDialog()
         Dim resultBox As New successbox
         If deldox.a2t = True Then
             Try
                 ' This single-argument overload deletes permanently and does not use the Recycle
                 ' Bin.
-                My.Computer.FileSystem.DeleteFile(TextBox1.Text & DataGridView2.CurrentCell.Value.ToString)
+                My.Computer.FileSystem.DeleteFile(currentlocation & DataGridView2.CurrentCell.Value.ToString)
                 resultBox.Label2.Text = ("The file has been deleted.")
             Catch ex As Exception
                 resultBox.Label2.Text = ("The file was not deleted: " & ex.Message.ToString)
@@ -588,7 +577,7 @@ Public Class fmgrv2
         If CNFSigma.a2t = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
-                My.Computer.FileSystem.WriteAllText(TextBox1.Text & CNFSigma.TextBox1.Text, CNFSigma.TextBox2.Text, False)
+                My.Computer.FileSystem.WriteAllText(currentlocation & CNFSigma.TextBox1.Text, CNFSigma.TextBox2.Text, False)
             Catch ex As Exception
                 Dim resultBox As New successbox
                 resultBox.Label2.Text = ("Failed to write new file: " & ex.Message.ToString)
@@ -616,12 +605,12 @@ Public Class fmgrv2
                 Case "Downloads"
                     Dim YesUniqueUser As String = My.User.Name
                     ' If My.User.Name contains the machine name, the "machine\" prefix is removed
-                    ' before the Downloads path is built.
+                    ' before the Downloads path is built; any other "domain\" prefix is removed too.
                     If YesUniqueUser.ToString.Contains(My.Computer.Name) Then
                         YesUniqueUser = YesUniqueUser.Replace(My.Computer.Name & "\", Nothing)
                         TextBox1.Text = "C:\users\" & YesUniqueUser & "\Downloads\"
                     Else
-                        TextBox1.Text = "C:\users\" & My.User.Name & "\Downloads\"
+                        TextBox1.Text = "C:\users\" & YesUniqueUser.Substring(YesUniqueUser.IndexOf("\") + 1) & "\Downloads\"
                     End If
                 Case Else
                     ' TextBox1 stays as it is, so Button3 reapplies the current path.

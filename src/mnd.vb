@@ -40,9 +40,10 @@ Public Class mnd
                 End If
 
                 ' Process.Start does not wait for net to finish, so success is judged after a
-                ' fixed 4-second pause that blocks the form. A slower mapping reports failure.
+                ' fixed 4-second pause that blocks the form. A slower mapping reports failure, and
+                ' so does one without a drive letter.
                 System.Threading.Thread.Sleep(4000)
-                If My.Computer.FileSystem.DirectoryExists(SelectedDrive.Text & "\") Then
+                If SelectedDrive.Text <> "" AndAlso My.Computer.FileSystem.DirectoryExists(SelectedDrive.Text & "\") Then
                     MsgBox("Drive successfully mapped.", MsgBoxStyle.Information)
                     Me.Close()
                 Else

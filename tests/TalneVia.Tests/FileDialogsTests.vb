@@ -127,6 +127,10 @@ Public Class FileDialogsTests
             Dim victim = Path.Combine(dir, "old.txt")
             File.WriteAllText(victim, "x")
             Dim fx = OpenExplorer(desk.Dock, dir)
+            ' A same-named file in a folder typed into the path box but not opened stays.
+            Dim other = Directory.CreateDirectory(desk.Folder.Item("other")).FullName
+            File.WriteAllText(Path.Combine(other, "old.txt"), "x")
+            fx.TextBox1.Text = other & "/"
             Dim asked = "", result = ""
             For Each answer In {"No", "Yes"}
                 SelectFile(fx, "old.txt")
@@ -147,6 +151,7 @@ Public Class FileDialogsTests
             Next
             Assert.Equal("The file has been deleted.", result)
             Assert.False(File.Exists(victim))
+            Assert.True(File.Exists(Path.Combine(other, "old.txt")))
             Assert.Empty(Names(fx.DataGridView2))
         End Using
     End Sub

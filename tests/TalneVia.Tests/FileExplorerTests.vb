@@ -50,7 +50,8 @@ Public Class FileExplorerTests
     Public Sub PathBoxListsFolderSearchFiltersAndOpenRunsFile()
         Using folder As New TestFolder()
             Try
-                Dim explorer = Browse(MakeDocs(folder))
+                ' Typed without its final separator.
+                Dim explorer = Browse(MakeDocs(folder).TrimEnd("/"c))
                 Assert.Equal({"letters", "photos"}, Names(explorer.DataGridView1))
                 Assert.Equal({"notes.txt", "run.sh"}, Names(explorer.DataGridView2))
                 explorer.searchbox.Text = "ph"
@@ -94,6 +95,11 @@ Public Class FileExplorerTests
                 DoubleClick(explorer.DataGridView1, "albums")
                 Assert.Equal(docs & "albums\", explorer.TextBox1.Text)
                 Assert.Equal({"/summer"}, Names(explorer.DataGridView1))
+                ' Back, with a folder row selected, returns to docs.
+                explorer.DataGridView1.CurrentCell = explorer.DataGridView1.Rows(0).Cells(0)
+                explorer.Button1.PerformClick()
+                Assert.Equal(docs, explorer.TextBox1.Text)
+                Assert.Equal({"albums", "letters", "photos"}, Names(explorer.DataGridView1))
             Finally
                 Ui.CloseAll()
             End Try
@@ -126,6 +132,7 @@ Public Class FileExplorerTests
     <Fact>
     Public Sub AddNetworkDriveListsFreeLettersAndRefusesInvalidOne()
         Using folder As New TestFolder()
+            Dim path = Environment.GetEnvironmentVariable("PATH")
             Try
                 Dim explorer = Browse(MakeDocs(folder))
                 DoubleClick(explorer.driview, "+ Add Network Drive")
@@ -139,7 +146,19 @@ Public Class FileExplorerTests
                 map.SelectedDrive.Text = "1:"
                 Assert.Equal("Invalid drive specification", said)
                 Assert.Equal("", map.SelectedDrive.Text)
+                ' A path without a drive letter: net (a stand-in here) maps no letter, while "\",
+                ' the current drive's root, exists.
+                Directory.CreateDirectory(folder.Item("\"))
+                Dim bin = Directory.CreateDirectory(folder.Item("bin")).FullName
+                File.WriteAllText(IO.Path.Combine(bin, "net"), "#!/bin/sh" & vbLf)
+                Process.Start("chmod", "+x " & IO.Path.Combine(bin, "net")).WaitForExit()
+                Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
+                map.SelectedPath.Text = "\\server\share"
+                Ui.AnswerMessageBox("OK", Sub(box) said = MessageText(box))
+                map.Button1.PerformClick()
+                Assert.Equal("Failed to map drive.", said)
             Finally
+                Environment.SetEnvironmentVariable("PATH", path)
                 Ui.CloseAll()
             End Try
         End Using

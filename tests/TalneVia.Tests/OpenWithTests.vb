@@ -49,16 +49,23 @@ Public Class OpenWithTests
                 Dim explorer = FileExplorerTests.Browse(docs)
                 OpenUsing(explorer, "run.sh", "[Default] Process Starter")
                 Assert.True(Ui.WaitFor(Function() File.Exists(folder.Item("ran")), 5000))
-                ' Notepad is offered when c:\windows\notepad.exe is there and started by its name:
-                ' a stand-in on PATH records the file it is given.
+                ' Notepad is offered when c:\windows\notepad.exe is there, pcs when pcs.exe is, and
+                ' each is started by its name: a stand-in on PATH records the first argument given.
                 File.WriteAllText(folder.Item("c:\windows\notepad.exe"), "")
+                File.WriteAllText(folder.Item("pcs.exe"), "")
+                File.WriteAllText(docs & "my notes.txt", "")
                 Dim bin = Directory.CreateDirectory(folder.Item("bin")).FullName
-                File.WriteAllText(IO.Path.Combine(bin, "notepad"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & folder.Item("notepad got") & """" & vbLf)
-                Process.Start("chmod", "+x " & IO.Path.Combine(bin, "notepad")).WaitForExit()
+                For Each tool In {"notepad", "pcs"}
+                    File.WriteAllText(IO.Path.Combine(bin, tool), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & folder.Item(tool & " got") & """" & vbLf)
+                    Process.Start("chmod", "+x " & IO.Path.Combine(bin, tool)).WaitForExit()
+                Next
                 Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
-                OpenUsing(explorer, "notes.txt", "Notepad")
-                Assert.True(Ui.WaitFor(Function() File.Exists(folder.Item("notepad got")) AndAlso File.ReadAllText(folder.Item("notepad got")) <> "", 5000))
-                Assert.Equal(docs & "notes.txt", File.ReadAllText(folder.Item("notepad got")).Trim())
+                For Each tool In {"Notepad", "pcs"}
+                    Dim got = folder.Item(tool.ToLower() & " got")
+                    OpenUsing(explorer, "my notes.txt", tool)
+                    Assert.True(Ui.WaitFor(Function() File.Exists(got) AndAlso File.ReadAllText(got) <> "", 5000))
+                    Assert.Equal(docs & "my notes.txt", File.ReadAllText(got).Trim())
+                Next
                 Assert.Empty(Application.OpenForms.OfType(Of AppCrash)())
             Finally
                 Environment.SetEnvironmentVariable("PATH", path)
