@@ -168,7 +168,7 @@ Public Class tasklistz
         ' x is matched against True and False through Select Case.
         Dim x = ICEngine.CheckForDir("C:\cgui\autostart")
         Select Case x
-            Case CBool(True)
+            Case True
                 OngoingThing.log("[Tasklistz] Verifying autostart applications, please wait...")
                 Try
                     For Each app In My.Computer.FileSystem.GetFiles("C:\cgui\autostart")
@@ -181,7 +181,7 @@ Public Class tasklistz
                 Catch xxx As Exception
                     Log("Error! " & xxx.Message.ToString)
                 End Try
-            Case CBool(False)
+            Case False
                 OngoingThing.log("[Tasklistz] No application autostart directory. Skipping...")
         End Select
 
@@ -278,8 +278,6 @@ Public Class tasklistz
     End Sub
 
     Private Sub frb_Tick(sender As Object, e As EventArgs) Handles frb.Tick
-        Dim UseRamInGb = True
-
         Try
             ' TotalPhysicalMemory is in bytes. Two divisions by 1024 give MB, and the Integer
             ' assignment rounds. Example: 8589934592 bytes gives 8192 MB.
@@ -297,10 +295,10 @@ Public Class tasklistz
                 Select Case notifiedxp
                     ' The log line is written once only. Later ticks match the second Case and do
                     ' nothing.
-                    Case CBool(False)
+                    Case False
                         notifiedxp = True
                         OngoingThing.log("[Tasklistz] [frb] Installed memory less than 1GB. Enabling XP mode to prevent issues with the monitor.")
-                    Case UseRamInGb
+                    Case True
                 End Select
 
             End If
