@@ -313,14 +313,11 @@ Public Class tasklistz
                 ' 8192 MB total and 3686 MB free give 8 GB and 4 GB.
                 totalRam = totalRam / 1024
                 freeRam = freeRam / 1024
-                Dim tempram As Integer = totalRam
-                totalRam = Convert.ToInt32(totalRam)
-                freeRam = Convert.ToInt32(freeRam)
                 freerambar.Maximum = totalRam
                 freerambar.Value = totalRam - freeRam
 
                 Try
-                    freerambartext.Text = freerambartext.Text & Environment.NewLine & tempram - freeRam & "GB / " & totalRam & "GB"
+                    freerambartext.Text = freerambartext.Text & Environment.NewLine & totalRam - freeRam & "GB / " & totalRam & "GB"
                 Catch exception As Exception
                     unsignedAppCrashLog = Me.Name & " failed to update FRB module properties..." & Environment.NewLine + exception.Message.ToString
                     unsignedCrash()
@@ -500,7 +497,6 @@ Public Class tasklistz
 
         TotalRam = TotalRam / 1024
         freeRam = freeRam / 1024
-        Dim tempram As Integer = TotalRam
         freerambar.Maximum = TotalRam
         freerambar.Value = TotalRam - freeRam
 
