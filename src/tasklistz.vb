@@ -213,20 +213,17 @@ Public Class tasklistz
     End Sub
     Public Sub taskzinit()
         Dim svr As String
-        Dim intln As Integer
 
         Log("Please wait whilst Taskzinit completes....")
         Log("Updating configuration now...")
         If My.Computer.FileSystem.FileExists("c:\cgui\inf\tasklistz.dll") Then
             Try
-                intln = 0
-                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(intln).ToString
+                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(0)
                 If svr.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
                 End If
-                intln = 1
-                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(intln).ToString
+                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(1)
                 If svr.ToLower = "uxpm=false" Then
                 Else
                     Me.XPModeForceUpdateMemoryToolStripMenuItem.Checked = True
