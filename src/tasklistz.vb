@@ -102,14 +102,13 @@ Public Class tasklistz
 
 
         Dim objQuery As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-        ' This local String hides the PerformanceCounter field of the same name within ssreload.
-        Dim cpu As String = Nothing
+        Dim cpuName As String = Nothing
         For Each o As System.Management.ManagementBaseObject In objQuery.Get()
             ' Only the first processor's name is shown. The core count label is overwritten on
             ' each pass, so the last processor wins.
-            If cpu = Nothing Then
-                cpu = o("name").ToString
-                identifiedCPU.Text = cpu
+            If cpuName = Nothing Then
+                cpuName = o("name").ToString
+                identifiedCPU.Text = cpuName
             Else
             End If
             Try
@@ -120,8 +119,8 @@ Public Class tasklistz
             End Try
         Next
         Label14.Text = "Logical Cores: " & Environment.ProcessorCount
-        Dim objProcessor As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
-        For Each o As System.Management.ManagementBaseObject In objProcessor.Get()
+        Dim objComputerSystem As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
+        For Each o As System.Management.ManagementBaseObject In objComputerSystem.Get()
             Try
                 Label10.Text = "Physical Processors: " & o("NumberOfProcessors").ToString
             Catch ex As Exception
@@ -178,8 +177,8 @@ Public Class tasklistz
                         DataGridView2.Rows.Insert(0, System.IO.Path.GetFileNameWithoutExtension(app).ToString)
                     Next
 
-                Catch xxx As Exception
-                    Log("Error! " & xxx.Message.ToString)
+                Catch ex As Exception
+                    Log("Error! " & ex.Message.ToString)
                 End Try
             Case False
                 OngoingThing.log("[Tasklistz] No application autostart directory. Skipping...")
