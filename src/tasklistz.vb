@@ -102,14 +102,13 @@ Public Class tasklistz
 
 
         Dim objQuery As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-        ' This local String hides the PerformanceCounter field of the same name within ssreload.
-        Dim cpu As String = Nothing
+        Dim cpuName As String = Nothing
         For Each o As System.Management.ManagementBaseObject In objQuery.Get()
             ' Only the first processor's name is shown. The core count label is overwritten on
             ' each pass, so the last processor wins.
-            If cpu = Nothing Then
-                cpu = o("name").ToString
-                identifiedCPU.Text = cpu
+            If cpuName = Nothing Then
+                cpuName = o("name").ToString
+                identifiedCPU.Text = cpuName
             Else
             End If
             Try
@@ -120,8 +119,8 @@ Public Class tasklistz
             End Try
         Next
         Label14.Text = "Logical Cores: " & Environment.ProcessorCount
-        Dim objProcessor As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
-        For Each o As System.Management.ManagementBaseObject In objProcessor.Get()
+        Dim objComputerSystem As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
+        For Each o As System.Management.ManagementBaseObject In objComputerSystem.Get()
             Try
                 Label10.Text = "Physical Processors: " & o("NumberOfProcessors").ToString
             Catch ex As Exception
@@ -168,7 +167,7 @@ Public Class tasklistz
         ' x is matched against True and False through Select Case.
         Dim x = ICEngine.CheckForDir("C:\cgui\autostart")
         Select Case x
-            Case CBool(True)
+            Case True
                 OngoingThing.log("[Tasklistz] Verifying autostart applications, please wait...")
                 Try
                     For Each app In My.Computer.FileSystem.GetFiles("C:\cgui\autostart")
@@ -178,10 +177,10 @@ Public Class tasklistz
                         DataGridView2.Rows.Insert(0, System.IO.Path.GetFileNameWithoutExtension(app).ToString)
                     Next
 
-                Catch xxx As Exception
-                    Log("Error! " & xxx.Message.ToString)
+                Catch ex As Exception
+                    Log("Error! " & ex.Message.ToString)
                 End Try
-            Case CBool(False)
+            Case False
                 OngoingThing.log("[Tasklistz] No application autostart directory. Skipping...")
         End Select
 
@@ -213,20 +212,17 @@ Public Class tasklistz
     End Sub
     Public Sub taskzinit()
         Dim svr As String
-        Dim intln As Integer
 
         Log("Please wait whilst Taskzinit completes....")
         Log("Updating configuration now...")
         If My.Computer.FileSystem.FileExists("c:\cgui\inf\tasklistz.dll") Then
             Try
-                intln = 0
-                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(intln).ToString
+                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(0)
                 If svr.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
                 End If
-                intln = 1
-                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(intln).ToString
+                svr = System.IO.File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(1)
                 If svr.ToLower = "uxpm=false" Then
                 Else
                     Me.XPModeForceUpdateMemoryToolStripMenuItem.Checked = True
@@ -278,8 +274,6 @@ Public Class tasklistz
     End Sub
 
     Private Sub frb_Tick(sender As Object, e As EventArgs) Handles frb.Tick
-        Dim UseRamInGb = True
-
         Try
             ' TotalPhysicalMemory is in bytes. Two divisions by 1024 give MB, and the Integer
             ' assignment rounds. Example: 8589934592 bytes gives 8192 MB.
@@ -297,10 +291,10 @@ Public Class tasklistz
                 Select Case notifiedxp
                     ' The log line is written once only. Later ticks match the second Case and do
                     ' nothing.
-                    Case CBool(False)
+                    Case False
                         notifiedxp = True
                         OngoingThing.log("[Tasklistz] [frb] Installed memory less than 1GB. Enabling XP mode to prevent issues with the monitor.")
-                    Case UseRamInGb
+                    Case True
                 End Select
 
             End If
@@ -315,14 +309,11 @@ Public Class tasklistz
                 ' 8192 MB total and 3686 MB free give 8 GB and 4 GB.
                 totalRam = totalRam / 1024
                 freeRam = freeRam / 1024
-                Dim tempram As Integer = totalRam
-                totalRam = Convert.ToInt32(totalRam)
-                freeRam = Convert.ToInt32(freeRam)
                 freerambar.Maximum = totalRam
                 freerambar.Value = totalRam - freeRam
 
                 Try
-                    freerambartext.Text = freerambartext.Text & Environment.NewLine & tempram - freeRam & "GB / " & totalRam & "GB"
+                    freerambartext.Text = freerambartext.Text & Environment.NewLine & totalRam - freeRam & "GB / " & totalRam & "GB"
                 Catch exception As Exception
                     unsignedAppCrashLog = Me.Name & " failed to update FRB module properties..." & Environment.NewLine + exception.Message.ToString
                     unsignedCrash()
@@ -502,7 +493,6 @@ Public Class tasklistz
 
         TotalRam = TotalRam / 1024
         freeRam = freeRam / 1024
-        Dim tempram As Integer = TotalRam
         freerambar.Maximum = TotalRam
         freerambar.Value = TotalRam - freeRam
 
