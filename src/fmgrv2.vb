@@ -553,7 +553,7 @@ Public Class fmgrv2
         deldox.Label2.Text = deldox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
         deldox.ShowDialog()
         Dim resultBox As New successbox
-        If deldox.a2t = True Then
+        If deldox.answer = True Then
             Try
                 ' This single-argument overload deletes permanently and does not use the Recycle
                 ' Bin.
@@ -574,7 +574,7 @@ Public Class fmgrv2
     Private Sub CreateNewFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateNewFileToolStripMenuItem.Click
         Dim CNFSigma As New fmgrv2_cnf
         CNFSigma.ShowDialog()
-        If CNFSigma.a2t = "write" Then
+        If CNFSigma.answer = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
                 My.Computer.FileSystem.WriteAllText(currentlocation & CNFSigma.TextBox1.Text, CNFSigma.TextBox2.Text, False)

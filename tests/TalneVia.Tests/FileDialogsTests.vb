@@ -275,14 +275,14 @@ Public Class FileDialogsTests
                                            End Sub)
             fx.ToolStripLabel1.PerformClick()
             Assert.Equal("declined", gotnm)
-            Dim a2t = "?"
+            Dim answer = "?"
             Ui.WhenShown(Of fmgrv2_cnf)(Sub(d)
                                             d.TextBox1.Text = "never.txt"
                                             d.Button2.PerformClick()
-                                            a2t = d.a2t
+                                            answer = d.answer
                                         End Sub)
             fx.CreateNewFileToolStripMenuItem.PerformClick()
-            Assert.Equal("", a2t)
+            Assert.Equal("", answer)
             SelectFile(fx, "keep.txt")
             Ui.WhenShown(Of fmgrv2_newdir)(Sub(d)
                                                d.TextBox1.Text = "other.txt"
