@@ -66,8 +66,8 @@ Public Class fmgrv2
         DataGridView2.AllowUserToResizeRows = False
         ' These names must match the Case labels in DataGridView3_CellDoubleClick. Any other name
         ' falls to Case Else and is only logged.
-        Dim stoi As String() = {"Desktop", "Downloads", "TalneVia", "Programs"}
-        For Each n In stoi
+        Dim locations As String() = {"Desktop", "Downloads", "TalneVia", "Programs"}
+        For Each n In locations
             Try
                 ' Inserting at index 0 reverses the order. The Sort below puts the list back in
                 ' alphabetical order.
@@ -118,9 +118,9 @@ Public Class fmgrv2
         Debug.WriteLine("sr2: dvw")
         playground.AppendText(Environment.NewLine & "scpu,wd,wd2")
         Dim abv As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim arrmultiline As String() = abv.Split(",")
+        Dim letters As String() = abv.Split(",")
         playground.AppendText(Environment.NewLine & "Identifying drives...")
-        For Each abc In arrmultiline
+        For Each abc In letters
             Try
                 Debug.Write("Checking & " & abc)
                 ' A letter is listed only if its root, e.g. "d:\", exists. It is shown without the
@@ -228,11 +228,11 @@ Public Class fmgrv2
         'Button1 is the "Back" button
         'It's much trickier than I thought to make this work.
         'This is the weird one.
-        Dim currm1 = currentlocation
+        Dim leftlocation = currentlocation
         currentlocation = lastlocation
-        Debug.WriteLine(currm1)
+        Debug.WriteLine(leftlocation)
         ' The location left behind becomes lastlocation, so pressing again goes back to it.
-        lastlocation = currm1
+        lastlocation = leftlocation
         TextBox1.Text = currentlocation.ToString
         superreload2()
     End Sub
@@ -295,41 +295,41 @@ Public Class fmgrv2
                 ' STRES is shown before the modal confrestzdrp dialog and closed after it.
                 ' STRES.RS is read only after the dialog returns, and only True opens the file.
                 STRES.Show()
-                Dim form1sr3 As New confrestzdrp
-                form1sr3.AppNM = (DataGridView2.CurrentCell.Value.ToString)
-                form1sr3.apptp = "Install/Modify Application data"
-                form1sr3.ShowDialog()
+                Dim confirmBox As New confrestzdrp
+                confirmBox.AppNM = DataGridView2.CurrentCell.Value.ToString
+                confirmBox.apptp = "Install/Modify Application data"
+                confirmBox.ShowDialog()
                 'setup detected, prompt to install
                 If STRES.RS = False Then
                 ElseIf STRES.RS = True Then
                     Try
                         Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                     Catch ex As Exception
-                        Dim OpenWithCGUI As New OpenWithCGUI
-                        OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
                         ' When the shell can't start the file, its extension becomes the type:
                         ' "notes.txt" gives "txt".
-                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                        OpenWithCGUI.ShowDialog()
+                        openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                        openWith.ShowDialog()
                     End Try
                 Else
                 End If
                 STRES.Close()
             ElseIf DataGridView2.CurrentCell.Value.ToString.ToLower.Contains(TextBox3.Text) Then
                 STRES.Show()
-                Dim form1sr3 As New confrestzdrp
-                form1sr3.AppNM = (DataGridView2.CurrentCell.Value.ToString)
-                form1sr3.apptp = "Requires administrative privillages"
-                form1sr3.ShowDialog()
+                Dim confirmBox As New confrestzdrp
+                confirmBox.AppNM = DataGridView2.CurrentCell.Value.ToString
+                confirmBox.apptp = "Requires administrative privillages"
+                confirmBox.ShowDialog()
                 If STRES.RS = False Then
                 ElseIf STRES.RS = True Then
                     Try
                         Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                     Catch
-                        Dim OpenWithCGUI As New OpenWithCGUI
-                        OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                        OpenWithCGUI.ShowDialog()
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                        openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                        openWith.ShowDialog()
                     End Try
                 Else
                 End If
@@ -340,10 +340,10 @@ Public Class fmgrv2
                 Try
                     Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                 Catch
-                    Dim OpenWithCGUI As New OpenWithCGUI
-                    OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                    OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                    OpenWithCGUI.ShowDialog()
+                    Dim openWith As New OpenWithCGUI
+                    openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                    openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                    openWith.ShowDialog()
                 End Try
             End If
         End If
@@ -420,7 +420,7 @@ Public Class fmgrv2
         Timer1.Stop()
         TextBox2.Clear()
         Dim abv As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim arrmultiline As String() = abv.Split(",")
+        Dim letters As String() = abv.Split(",")
         For Each dgvr As DataGridViewRow In driview.Rows
             Try
                 ' TextBox2 is a hidden buffer with one line per drive row. A letter already
@@ -431,7 +431,7 @@ Public Class fmgrv2
             End Try
         Next
 
-        For Each abc In arrmultiline
+        For Each abc In letters
             Try
                 If My.Computer.FileSystem.DirectoryExists(abc & ":\") Then
                     If TextBox2.Text.Contains(abc & ":") Then
@@ -503,10 +503,10 @@ Public Class fmgrv2
 
     Private Sub OpenUsingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenUsingToolStripMenuItem.Click
         Try
-            Dim OpenWithCGUI As New OpenWithCGUI
-            OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-            OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-            OpenWithCGUI.ShowDialog()
+            Dim openWith As New OpenWithCGUI
+            openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+            openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+            openWith.ShowDialog()
         Catch ex As Exception
 
         End Try
@@ -572,12 +572,12 @@ Public Class fmgrv2
     End Sub
 
     Private Sub CreateNewFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateNewFileToolStripMenuItem.Click
-        Dim CNFSigma As New fmgrv2_cnf
-        CNFSigma.ShowDialog()
-        If CNFSigma.answer = "write" Then
+        Dim newFileBox As New fmgrv2_cnf
+        newFileBox.ShowDialog()
+        If newFileBox.answer = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
-                My.Computer.FileSystem.WriteAllText(currentlocation & CNFSigma.TextBox1.Text, CNFSigma.TextBox2.Text, False)
+                My.Computer.FileSystem.WriteAllText(currentlocation & newFileBox.TextBox1.Text, newFileBox.TextBox2.Text, False)
             Catch ex As Exception
                 Dim resultBox As New successbox
                 resultBox.Label2.Text = ("Failed to write new file: " & ex.Message.ToString)
@@ -603,14 +603,14 @@ Public Class fmgrv2
                 Case "Programs"
                     TextBox1.Text = "C:\cgui\apps\"
                 Case "Downloads"
-                    Dim YesUniqueUser As String = My.User.Name
+                    Dim userName As String = My.User.Name
                     ' If My.User.Name contains the machine name, the "machine\" prefix is removed
                     ' before the Downloads path is built; any other "domain\" prefix is removed too.
-                    If YesUniqueUser.ToString.Contains(My.Computer.Name) Then
-                        YesUniqueUser = YesUniqueUser.Replace(My.Computer.Name & "\", Nothing)
-                        TextBox1.Text = "C:\users\" & YesUniqueUser & "\Downloads\"
+                    If userName.Contains(My.Computer.Name) Then
+                        userName = userName.Replace(My.Computer.Name & "\", Nothing)
+                        TextBox1.Text = "C:\users\" & userName & "\Downloads\"
                     Else
-                        TextBox1.Text = "C:\users\" & YesUniqueUser.Substring(YesUniqueUser.IndexOf("\") + 1) & "\Downloads\"
+                        TextBox1.Text = "C:\users\" & userName.Substring(userName.IndexOf("\") + 1) & "\Downloads\"
                     End If
                 Case Else
                     ' TextBox1 stays as it is, so Button3 reapplies the current path.
