@@ -50,9 +50,9 @@ Public Class fmgrAppL
         Try
             ' The shortcut file holds just the path to start, so the grid text plus the extension
             ' locates it.
-            Dim AppLPPT As String = My.Computer.FileSystem.ReadAllText(InstDir & DataGridView1.CurrentCell.Value.ToString & ".AppL")
+            Dim apppath As String = My.Computer.FileSystem.ReadAllText(InstDir & DataGridView1.CurrentCell.Value.ToString & ".AppL")
             Try
-                Process.Start(AppLPPT)
+                Process.Start(apppath)
             Catch ex As Exception
                 MsgBox("Unable to start the application.")
             End Try
@@ -80,11 +80,11 @@ Public Class fmgrAppL
             ' Both lists are read by the same index, so line N of the path list pairs with line N
             ' of the name list. Each list needs at least 12 lines, or ElementAt throws and the
             ' scan stops at the message below.
-            For ogg = 0 To 11
-                Dim prgn As String = System.IO.File.ReadAllLines("c:\cgui\inf\recsap.dll").ElementAt(ogg).ToString
-                If My.Computer.FileSystem.FileExists(prgn) = True Then
-                    Dim prgnN As String = System.IO.File.ReadAllLines("c:\cgui\inf\recsnm.dll").ElementAt(ogg).ToString
-                    My.Computer.FileSystem.WriteAllText("c:\cgui\cspp\" & prgnN & ".AppL", prgn, False)
+            For i = 0 To 11
+                Dim prgpath As String = System.IO.File.ReadAllLines("c:\cgui\inf\recsap.dll").ElementAt(i)
+                If My.Computer.FileSystem.FileExists(prgpath) = True Then
+                    Dim prgname As String = System.IO.File.ReadAllLines("c:\cgui\inf\recsnm.dll").ElementAt(i)
+                    My.Computer.FileSystem.WriteAllText("c:\cgui\cspp\" & prgname & ".AppL", prgpath, False)
                 End If
             Next
         Catch ex As Exception
