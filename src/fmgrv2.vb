@@ -4,7 +4,7 @@
 ''' currentlocation.
 ''' </summary>
 Public Class fmgrv2
-    Public avdisks As String = 0
+    Public avdisks As Integer = 0
     'current location means form startup is at C:\ 
     Public lastlocation As String = "c:\"
     ''' <summary>
