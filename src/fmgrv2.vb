@@ -80,7 +80,6 @@ Public Class fmgrv2
         Next
         DataGridView3.Sort(DataGridView3.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         playground.AppendText(Environment.NewLine & "IsCatHere?")
-        Dim catstatus As Boolean = False
         ' When cat.inf can be read, its text replaces TextBox3's designer default. That text is
         ' the substring that marks a file as needing confirmation on double-click. If the file is
         ' missing or unreadable, the designer default stays.
@@ -88,14 +87,11 @@ Public Class fmgrv2
             TextBox3.Multiline = True
             Try
                 TextBox3.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\cat.inf")
-                catstatus = True
                 playground.AppendText(Environment.NewLine & "Yes")
             Catch ex As Exception
-                catstatus = False
                 playground.AppendText(Environment.NewLine & "Yes, but corrupt.")
             End Try
         Else
-            catstatus = False
             playground.AppendText(Environment.NewLine & "No, F1 queue rebuild...")
         End If
         playground.AppendText(Environment.NewLine & "Fix Appocit....")
@@ -275,17 +271,12 @@ Public Class fmgrv2
     ''' </summary>
     Private Sub DataGridView2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
-        Dim catstatus As Boolean = False
         If My.Computer.FileSystem.FileExists("C:\cgui\inf\cat.inf") Then
             TextBox3.Multiline = True
             Try
                 TextBox3.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\cat.inf")
-                catstatus = True
             Catch ex As Exception
-                catstatus = False
             End Try
-        Else
-            catstatus = False
         End If
         ' If the file has gone since the grid was filled, the double-click does nothing.
         If My.Computer.FileSystem.FileExists(currentlocation & DataGridView2.CurrentCell.Value) Then
