@@ -118,9 +118,9 @@ Public Class OpenWithCGUI
         Dim bfname As String() = {"c:\windows\notepad.exe", "c:\windows\system32\cmd.exe"}
         Dim fname As String() = {"Notepad", "Windows Command Prompt"}
         For x As Integer = 0 To bfname.Length - 1
-            If (ICEngine.CheckForFile(bfname(x).ToString) = True) Then
+            If (ICEngine.CheckForFile(bfname(x)) = True) Then
                 Try
-                    addObj(fname(x).ToString)
+                    addObj(fname(x))
                 Catch ex As Exception
 
                 End Try
@@ -133,10 +133,10 @@ Public Class OpenWithCGUI
         Dim fname As String() = {"TalneVia Application Launcher", "TalneVia MD5-Gen", "TalneVia Photos App", "pcs"}
         For x As Integer = 0 To bfname.Length - 1
             ICEngine.log("[OpenWithCGUI] OW is searching for " & bfname(x) & " also known as " & fname(x))
-            If (ICEngine.CheckForFile(bfname(x).ToString) = True) Then
+            If (ICEngine.CheckForFile(bfname(x)) = True) Then
                 Try
                     ICEngine.log("[OpenWithCGUI] Discovered " & fname(x) & " @ " & x)
-                    addObj(fname(x).ToString)
+                    addObj(fname(x))
                 Catch ex As Exception
                     ICEngine.log("[OpenWithCGUI] Error adding. Trying a secondary method to resolve this.")
                     Try

@@ -21,7 +21,7 @@ Public Class fmgrAppL
                     ' shortcut name.
                     File2 = File2.Replace(InstDir, Nothing)
                     File2 = File2.Replace(".AppL", Nothing)
-                    DataGridView1.Rows.Insert(0, File2.ToString)
+                    DataGridView1.Rows.Insert(0, File2)
                 Next
 
             Catch myEx As Exception

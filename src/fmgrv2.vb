@@ -152,8 +152,8 @@ Public Class fmgrv2
                     ' becomes "Users".
                     dirmod = dirmod.Replace(currentlocation, Nothing)
                     dirmod = dirmod.Replace("\", Nothing)
-                    DataGridView1.Rows.Insert(0, dirmod.ToString)
-                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod.ToString)
+                    DataGridView1.Rows.Insert(0, dirmod)
+                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod)
                 Catch ex As Exception
 
                 End Try
@@ -169,7 +169,7 @@ Public Class fmgrv2
                     Dim filemod = file
                     filemod = filemod.Replace(currentlocation, Nothing)
                     filemod = filemod.Replace("\", Nothing)
-                    DataGridView2.Rows.Insert(0, filemod.ToString)
+                    DataGridView2.Rows.Insert(0, filemod)
                 Catch ex As Exception
 
                 End Try
@@ -204,7 +204,7 @@ Public Class fmgrv2
             lastlocation = currentlocation
             ' Drive rows hold "d:", so adding "\" gives the root "d:\".
             currentlocation = driview.CurrentCell.Value & "\"
-            TextBox1.Text = currentlocation.ToString
+            TextBox1.Text = currentlocation
             superreload2()
         End If
     End Sub
@@ -213,7 +213,7 @@ Public Class fmgrv2
         If e.RowIndex < 0 Then Exit Sub
         lastlocation = currentlocation
         currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
-        TextBox1.Text = currentlocation.ToString
+        TextBox1.Text = currentlocation
         superreload2()
     End Sub
 
@@ -229,7 +229,7 @@ Public Class fmgrv2
         Debug.WriteLine(leftlocation)
         ' The location left behind becomes lastlocation, so pressing again goes back to it.
         lastlocation = leftlocation
-        TextBox1.Text = currentlocation.ToString
+        TextBox1.Text = currentlocation
         superreload2()
     End Sub
 
@@ -245,13 +245,13 @@ Public Class fmgrv2
             lastlocation = currentlocation
             ' Later joins assume it ends with a separator, so one is added when the typed text
             ' lacks it.
-            currentlocation = TextBox1.Text.ToString
+            currentlocation = TextBox1.Text
             If Not currentlocation.EndsWith("\") AndAlso Not currentlocation.EndsWith("/") Then currentlocation &= IO.Path.DirectorySeparatorChar
             superreload2()
         Else
             If My.Computer.FileSystem.FileExists(TextBox1.Text) Then
                 Try
-                    Process.Start(TextBox1.Text.ToString)
+                    Process.Start(TextBox1.Text)
                 Catch ex As Exception
                     Form1.UnsignedAppCrashTag = "f1/mssreload"
                     Form1.unsignedAppCrashLog = (errorSTRs.fileNotExist)
@@ -357,13 +357,13 @@ Public Class fmgrv2
                     dirmod = dirmod.Replace(currentlocation, Nothing)
                     dirmod = dirmod.Replace("\", Nothing)
 
-                    If dirmod.ToString.Contains(searchbox.Text.ToString) Then
-                        DataGridView1.Rows.Insert(0, dirmod.ToString)
+                    If dirmod.Contains(searchbox.Text) Then
+                        DataGridView1.Rows.Insert(0, dirmod)
                     Else
 
                     End If
 
-                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod.ToString)
+                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod)
                 Catch ex As Exception
 
                 End Try
@@ -377,8 +377,8 @@ Public Class fmgrv2
                     Dim filemod = file
                     filemod = filemod.Replace(currentlocation, Nothing)
                     filemod = filemod.Replace("\", Nothing)
-                    If filemod.ToString.Contains(searchbox.Text.ToString) Then
-                        DataGridView2.Rows.Insert(0, filemod.ToString)
+                    If filemod.Contains(searchbox.Text) Then
+                        DataGridView2.Rows.Insert(0, filemod)
                     Else
 
                     End If

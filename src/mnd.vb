@@ -63,7 +63,7 @@ Public Class mnd
 
     Private Sub SelectedDrive_TextChanged(sender As Object, e As EventArgs) Handles SelectedDrive.TextChanged
         ' Only listed free letters pass, matched case-sensitively, so "A:" is rejected.
-        If SelectedDrive.Items.Contains(SelectedDrive.Text.ToString) OrElse SelectedDrive.Text = "" Then
+        If SelectedDrive.Items.Contains(SelectedDrive.Text) OrElse SelectedDrive.Text = "" Then
         Else
             MsgBox("Invalid drive specification")
             ' Clearing re-fires this handler; empty text passes.
