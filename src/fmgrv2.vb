@@ -458,17 +458,17 @@ Public Class fmgrv2
     ''' shows the first attempt's error.
     ''' </summary>
     Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
-        Dim nfdir As New fmgrv2_newdir
-        nfdir.ShowDialog()
-        If nfdir.gotnm = "declined" Then
+        Dim newFolderBox As New fmgrv2_newdir
+        newFolderBox.ShowDialog()
+        If newFolderBox.gotnm = "declined" Then
 
         Else
             Try
-                My.Computer.FileSystem.CreateDirectory(currentlocation & "\" & nfdir.gotnm)
+                My.Computer.FileSystem.CreateDirectory(currentlocation & "\" & newFolderBox.gotnm)
                 superreload2()
             Catch ex As Exception
                 Try
-                    My.Computer.FileSystem.CreateDirectory(currentlocation & nfdir.gotnm)
+                    My.Computer.FileSystem.CreateDirectory(currentlocation & newFolderBox.gotnm)
                     superreload2()
                 Catch ex2 As Exception
                     Dim resultBox As New successbox
@@ -517,18 +517,18 @@ Public Class fmgrv2
     End Sub
 
     Private Sub RenameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenameToolStripMenuItem.Click
-        Dim xrenm As New fmgrv2_newdir
-        xrenm.Label1.Text = "fmgrv2 // Rename File"
-        xrenm.Label2.Text = "Type a new name for the file " & DataGridView2.CurrentCell.Value.ToString
-        xrenm.TextBox1.Text = DataGridView2.CurrentCell.Value.ToString
-        xrenm.ShowDialog()
-        If xrenm.gotnm = "declined" Then
+        Dim renameBox As New fmgrv2_newdir
+        renameBox.Label1.Text = "fmgrv2 // Rename File"
+        renameBox.Label2.Text = "Type a new name for the file " & DataGridView2.CurrentCell.Value.ToString
+        renameBox.TextBox1.Text = DataGridView2.CurrentCell.Value.ToString
+        renameBox.ShowDialog()
+        If renameBox.gotnm = "declined" Then
 
         Else
             Try
                 ' RenameFile takes a new name only, not a path. The source path is built from
                 ' currentlocation.
-                My.Computer.FileSystem.RenameFile(currentlocation & DataGridView2.CurrentCell.Value.ToString, xrenm.gotnm)
+                My.Computer.FileSystem.RenameFile(currentlocation & DataGridView2.CurrentCell.Value.ToString, renameBox.gotnm)
                 superreload2()
             Catch ex As Exception
                 Dim resultBox As New successbox
@@ -539,12 +539,12 @@ Public Class fmgrv2
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
-        Dim deldox As New fmgrv2_df
+        Dim deleteBox As New fmgrv2_df
         ' The full path is added to the dialog's own text.
-        deldox.Label2.Text = deldox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
-        deldox.ShowDialog()
+        deleteBox.Label2.Text = deleteBox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
+        deleteBox.ShowDialog()
         Dim resultBox As New successbox
-        If deldox.answer = True Then
+        If deleteBox.answer = True Then
             Try
                 ' This single-argument overload deletes permanently and does not use the Recycle
                 ' Bin.
