@@ -4,7 +4,7 @@
 ''' currentlocation.
 ''' </summary>
 Public Class fmgrv2
-    Public avdisks As String = 0
+    Public avdisks As Integer = 0
     'current location means form startup is at C:\ 
     Public lastlocation As String = "c:\"
     ''' <summary>
@@ -66,8 +66,8 @@ Public Class fmgrv2
         DataGridView2.AllowUserToResizeRows = False
         ' These names must match the Case labels in DataGridView3_CellDoubleClick. Any other name
         ' falls to Case Else and is only logged.
-        Dim stoi As String() = {"Desktop", "Downloads", "TalneVia", "Programs"}
-        For Each n In stoi
+        Dim locations As String() = {"Desktop", "Downloads", "TalneVia", "Programs"}
+        For Each n In locations
             Try
                 ' Inserting at index 0 reverses the order. The Sort below puts the list back in
                 ' alphabetical order.
@@ -80,7 +80,6 @@ Public Class fmgrv2
         Next
         DataGridView3.Sort(DataGridView3.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         playground.AppendText(Environment.NewLine & "IsCatHere?")
-        Dim catstatus As Boolean = False
         ' When cat.inf can be read, its text replaces TextBox3's designer default. That text is
         ' the substring that marks a file as needing confirmation on double-click. If the file is
         ' missing or unreadable, the designer default stays.
@@ -88,14 +87,11 @@ Public Class fmgrv2
             TextBox3.Multiline = True
             Try
                 TextBox3.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\cat.inf")
-                catstatus = True
                 playground.AppendText(Environment.NewLine & "Yes")
             Catch ex As Exception
-                catstatus = False
                 playground.AppendText(Environment.NewLine & "Yes, but corrupt.")
             End Try
         Else
-            catstatus = False
             playground.AppendText(Environment.NewLine & "No, F1 queue rebuild...")
         End If
         playground.AppendText(Environment.NewLine & "Fix Appocit....")
@@ -118,9 +114,9 @@ Public Class fmgrv2
         Debug.WriteLine("sr2: dvw")
         playground.AppendText(Environment.NewLine & "scpu,wd,wd2")
         Dim abv As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim arrmultiline As String() = abv.Split(",")
+        Dim letters As String() = abv.Split(",")
         playground.AppendText(Environment.NewLine & "Identifying drives...")
-        For Each abc In arrmultiline
+        For Each abc In letters
             Try
                 Debug.Write("Checking & " & abc)
                 ' A letter is listed only if its root, e.g. "d:\", exists. It is shown without the
@@ -156,8 +152,8 @@ Public Class fmgrv2
                     ' becomes "Users".
                     dirmod = dirmod.Replace(currentlocation, Nothing)
                     dirmod = dirmod.Replace("\", Nothing)
-                    DataGridView1.Rows.Insert(0, dirmod.ToString)
-                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod.ToString)
+                    DataGridView1.Rows.Insert(0, dirmod)
+                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod)
                 Catch ex As Exception
 
                 End Try
@@ -173,7 +169,7 @@ Public Class fmgrv2
                     Dim filemod = file
                     filemod = filemod.Replace(currentlocation, Nothing)
                     filemod = filemod.Replace("\", Nothing)
-                    DataGridView2.Rows.Insert(0, filemod.ToString)
+                    DataGridView2.Rows.Insert(0, filemod)
                 Catch ex As Exception
 
                 End Try
@@ -208,7 +204,7 @@ Public Class fmgrv2
             lastlocation = currentlocation
             ' Drive rows hold "d:", so adding "\" gives the root "d:\".
             currentlocation = driview.CurrentCell.Value & "\"
-            TextBox1.Text = currentlocation.ToString
+            TextBox1.Text = currentlocation
             superreload2()
         End If
     End Sub
@@ -217,7 +213,7 @@ Public Class fmgrv2
         If e.RowIndex < 0 Then Exit Sub
         lastlocation = currentlocation
         currentlocation = currentlocation & DataGridView1.CurrentCell.Value & "\"
-        TextBox1.Text = currentlocation.ToString
+        TextBox1.Text = currentlocation
         superreload2()
     End Sub
 
@@ -228,12 +224,12 @@ Public Class fmgrv2
         'Button1 is the "Back" button
         'It's much trickier than I thought to make this work.
         'This is the weird one.
-        Dim currm1 = currentlocation
+        Dim leftlocation = currentlocation
         currentlocation = lastlocation
-        Debug.WriteLine(currm1)
+        Debug.WriteLine(leftlocation)
         ' The location left behind becomes lastlocation, so pressing again goes back to it.
-        lastlocation = currm1
-        TextBox1.Text = currentlocation.ToString
+        lastlocation = leftlocation
+        TextBox1.Text = currentlocation
         superreload2()
     End Sub
 
@@ -249,13 +245,13 @@ Public Class fmgrv2
             lastlocation = currentlocation
             ' Later joins assume it ends with a separator, so one is added when the typed text
             ' lacks it.
-            currentlocation = TextBox1.Text.ToString
+            currentlocation = TextBox1.Text
             If Not currentlocation.EndsWith("\") AndAlso Not currentlocation.EndsWith("/") Then currentlocation &= IO.Path.DirectorySeparatorChar
             superreload2()
         Else
             If My.Computer.FileSystem.FileExists(TextBox1.Text) Then
                 Try
-                    Process.Start(TextBox1.Text.ToString)
+                    Process.Start(TextBox1.Text)
                 Catch ex As Exception
                     Form1.UnsignedAppCrashTag = "f1/mssreload"
                     Form1.unsignedAppCrashLog = (errorSTRs.fileNotExist)
@@ -275,17 +271,12 @@ Public Class fmgrv2
     ''' </summary>
     Private Sub DataGridView2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
-        Dim catstatus As Boolean = False
         If My.Computer.FileSystem.FileExists("C:\cgui\inf\cat.inf") Then
             TextBox3.Multiline = True
             Try
                 TextBox3.Text = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\cat.inf")
-                catstatus = True
             Catch ex As Exception
-                catstatus = False
             End Try
-        Else
-            catstatus = False
         End If
         ' If the file has gone since the grid was filled, the double-click does nothing.
         If My.Computer.FileSystem.FileExists(currentlocation & DataGridView2.CurrentCell.Value) Then
@@ -295,41 +286,41 @@ Public Class fmgrv2
                 ' STRES is shown before the modal confrestzdrp dialog and closed after it.
                 ' STRES.RS is read only after the dialog returns, and only True opens the file.
                 STRES.Show()
-                Dim form1sr3 As New confrestzdrp
-                form1sr3.AppNM = (DataGridView2.CurrentCell.Value.ToString)
-                form1sr3.apptp = "Install/Modify Application data"
-                form1sr3.ShowDialog()
+                Dim confirmBox As New confrestzdrp
+                confirmBox.AppNM = DataGridView2.CurrentCell.Value.ToString
+                confirmBox.apptp = "Install/Modify Application data"
+                confirmBox.ShowDialog()
                 'setup detected, prompt to install
                 If STRES.RS = False Then
                 ElseIf STRES.RS = True Then
                     Try
                         Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                     Catch ex As Exception
-                        Dim OpenWithCGUI As New OpenWithCGUI
-                        OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
                         ' When the shell can't start the file, its extension becomes the type:
                         ' "notes.txt" gives "txt".
-                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                        OpenWithCGUI.ShowDialog()
+                        openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                        openWith.ShowDialog()
                     End Try
                 Else
                 End If
                 STRES.Close()
             ElseIf DataGridView2.CurrentCell.Value.ToString.ToLower.Contains(TextBox3.Text) Then
                 STRES.Show()
-                Dim form1sr3 As New confrestzdrp
-                form1sr3.AppNM = (DataGridView2.CurrentCell.Value.ToString)
-                form1sr3.apptp = "Requires administrative privillages"
-                form1sr3.ShowDialog()
+                Dim confirmBox As New confrestzdrp
+                confirmBox.AppNM = DataGridView2.CurrentCell.Value.ToString
+                confirmBox.apptp = "Requires administrative privillages"
+                confirmBox.ShowDialog()
                 If STRES.RS = False Then
                 ElseIf STRES.RS = True Then
                     Try
                         Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                     Catch
-                        Dim OpenWithCGUI As New OpenWithCGUI
-                        OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                        OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                        OpenWithCGUI.ShowDialog()
+                        Dim openWith As New OpenWithCGUI
+                        openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                        openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                        openWith.ShowDialog()
                     End Try
                 Else
                 End If
@@ -340,10 +331,10 @@ Public Class fmgrv2
                 Try
                     Process.Start(currentlocation & DataGridView2.CurrentCell.Value)
                 Catch
-                    Dim OpenWithCGUI As New OpenWithCGUI
-                    OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-                    OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-                    OpenWithCGUI.ShowDialog()
+                    Dim openWith As New OpenWithCGUI
+                    openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+                    openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+                    openWith.ShowDialog()
                 End Try
             End If
         End If
@@ -366,13 +357,13 @@ Public Class fmgrv2
                     dirmod = dirmod.Replace(currentlocation, Nothing)
                     dirmod = dirmod.Replace("\", Nothing)
 
-                    If dirmod.ToString.Contains(searchbox.Text.ToString) Then
-                        DataGridView1.Rows.Insert(0, dirmod.ToString)
+                    If dirmod.Contains(searchbox.Text) Then
+                        DataGridView1.Rows.Insert(0, dirmod)
                     Else
 
                     End If
 
-                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod.ToString)
+                    Debug.WriteLine("[fmrg] [SuperReload] " & dirmod)
                 Catch ex As Exception
 
                 End Try
@@ -386,8 +377,8 @@ Public Class fmgrv2
                     Dim filemod = file
                     filemod = filemod.Replace(currentlocation, Nothing)
                     filemod = filemod.Replace("\", Nothing)
-                    If filemod.ToString.Contains(searchbox.Text.ToString) Then
-                        DataGridView2.Rows.Insert(0, filemod.ToString)
+                    If filemod.Contains(searchbox.Text) Then
+                        DataGridView2.Rows.Insert(0, filemod)
                     Else
 
                     End If
@@ -420,7 +411,7 @@ Public Class fmgrv2
         Timer1.Stop()
         TextBox2.Clear()
         Dim abv As String = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
-        Dim arrmultiline As String() = abv.Split(",")
+        Dim letters As String() = abv.Split(",")
         For Each dgvr As DataGridViewRow In driview.Rows
             Try
                 ' TextBox2 is a hidden buffer with one line per drive row. A letter already
@@ -431,7 +422,7 @@ Public Class fmgrv2
             End Try
         Next
 
-        For Each abc In arrmultiline
+        For Each abc In letters
             Try
                 If My.Computer.FileSystem.DirectoryExists(abc & ":\") Then
                     If TextBox2.Text.Contains(abc & ":") Then
@@ -467,17 +458,17 @@ Public Class fmgrv2
     ''' shows the first attempt's error.
     ''' </summary>
     Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
-        Dim nfdir As New fmgrv2_newdir
-        nfdir.ShowDialog()
-        If nfdir.gotnm = "declined" Then
+        Dim newFolderBox As New fmgrv2_newdir
+        newFolderBox.ShowDialog()
+        If newFolderBox.gotnm = "declined" Then
 
         Else
             Try
-                My.Computer.FileSystem.CreateDirectory(currentlocation & "\" & nfdir.gotnm)
+                My.Computer.FileSystem.CreateDirectory(currentlocation & "\" & newFolderBox.gotnm)
                 superreload2()
             Catch ex As Exception
                 Try
-                    My.Computer.FileSystem.CreateDirectory(currentlocation & nfdir.gotnm)
+                    My.Computer.FileSystem.CreateDirectory(currentlocation & newFolderBox.gotnm)
                     superreload2()
                 Catch ex2 As Exception
                     Dim resultBox As New successbox
@@ -503,10 +494,10 @@ Public Class fmgrv2
 
     Private Sub OpenUsingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenUsingToolStripMenuItem.Click
         Try
-            Dim OpenWithCGUI As New OpenWithCGUI
-            OpenWithCGUI.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
-            OpenWithCGUI.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
-            OpenWithCGUI.ShowDialog()
+            Dim openWith As New OpenWithCGUI
+            openWith.applicationpath = currentlocation & DataGridView2.CurrentCell.Value.ToString()
+            openWith.ApplicationType = IO.Path.GetExtension(DataGridView2.CurrentCell.Value.ToString).TrimStart("."c)
+            openWith.ShowDialog()
         Catch ex As Exception
 
         End Try
@@ -526,18 +517,18 @@ Public Class fmgrv2
     End Sub
 
     Private Sub RenameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenameToolStripMenuItem.Click
-        Dim xrenm As New fmgrv2_newdir
-        xrenm.Label1.Text = "fmgrv2 // Rename File"
-        xrenm.Label2.Text = "Type a new name for the file " & DataGridView2.CurrentCell.Value.ToString
-        xrenm.TextBox1.Text = DataGridView2.CurrentCell.Value.ToString
-        xrenm.ShowDialog()
-        If xrenm.gotnm = "declined" Then
+        Dim renameBox As New fmgrv2_newdir
+        renameBox.Label1.Text = "fmgrv2 // Rename File"
+        renameBox.Label2.Text = "Type a new name for the file " & DataGridView2.CurrentCell.Value.ToString
+        renameBox.TextBox1.Text = DataGridView2.CurrentCell.Value.ToString
+        renameBox.ShowDialog()
+        If renameBox.gotnm = "declined" Then
 
         Else
             Try
                 ' RenameFile takes a new name only, not a path. The source path is built from
                 ' currentlocation.
-                My.Computer.FileSystem.RenameFile(currentlocation & DataGridView2.CurrentCell.Value.ToString, xrenm.gotnm)
+                My.Computer.FileSystem.RenameFile(currentlocation & DataGridView2.CurrentCell.Value.ToString, renameBox.gotnm)
                 superreload2()
             Catch ex As Exception
                 Dim resultBox As New successbox
@@ -548,12 +539,12 @@ Public Class fmgrv2
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
-        Dim deldox As New fmgrv2_df
+        Dim deleteBox As New fmgrv2_df
         ' The full path is added to the dialog's own text.
-        deldox.Label2.Text = deldox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
-        deldox.ShowDialog()
+        deleteBox.Label2.Text = deleteBox.Label2.Text & Environment.NewLine & currentlocation & DataGridView2.CurrentCell.Value.ToString
+        deleteBox.ShowDialog()
         Dim resultBox As New successbox
-        If deldox.a2t = True Then
+        If deleteBox.answer = True Then
             Try
                 ' This single-argument overload deletes permanently and does not use the Recycle
                 ' Bin.
@@ -572,12 +563,12 @@ Public Class fmgrv2
     End Sub
 
     Private Sub CreateNewFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateNewFileToolStripMenuItem.Click
-        Dim CNFSigma As New fmgrv2_cnf
-        CNFSigma.ShowDialog()
-        If CNFSigma.a2t = "write" Then
+        Dim newFileBox As New fmgrv2_cnf
+        newFileBox.ShowDialog()
+        If newFileBox.answer = "write" Then
             Try
                 ' Append is False, so an existing file with the same name is overwritten.
-                My.Computer.FileSystem.WriteAllText(currentlocation & CNFSigma.TextBox1.Text, CNFSigma.TextBox2.Text, False)
+                My.Computer.FileSystem.WriteAllText(currentlocation & newFileBox.TextBox1.Text, newFileBox.TextBox2.Text, False)
             Catch ex As Exception
                 Dim resultBox As New successbox
                 resultBox.Label2.Text = ("Failed to write new file: " & ex.Message.ToString)
@@ -603,14 +594,14 @@ Public Class fmgrv2
                 Case "Programs"
                     TextBox1.Text = "C:\cgui\apps\"
                 Case "Downloads"
-                    Dim YesUniqueUser As String = My.User.Name
+                    Dim userName As String = My.User.Name
                     ' If My.User.Name contains the machine name, the "machine\" prefix is removed
                     ' before the Downloads path is built; any other "domain\" prefix is removed too.
-                    If YesUniqueUser.ToString.Contains(My.Computer.Name) Then
-                        YesUniqueUser = YesUniqueUser.Replace(My.Computer.Name & "\", Nothing)
-                        TextBox1.Text = "C:\users\" & YesUniqueUser & "\Downloads\"
+                    If userName.Contains(My.Computer.Name) Then
+                        userName = userName.Replace(My.Computer.Name & "\", Nothing)
+                        TextBox1.Text = "C:\users\" & userName & "\Downloads\"
                     Else
-                        TextBox1.Text = "C:\users\" & YesUniqueUser.Substring(YesUniqueUser.IndexOf("\") + 1) & "\Downloads\"
+                        TextBox1.Text = "C:\users\" & userName.Substring(userName.IndexOf("\") + 1) & "\Downloads\"
                     End If
                 Case Else
                     ' TextBox1 stays as it is, so Button3 reapplies the current path.
