@@ -36,30 +36,30 @@ Partial Public Class CoreSettings
 
     Sub getSpecs()
         log("[GetSpecs] Loading now...")
-        Dim manu, psr1, psr3, psr4, psr2, os, gpu As String
+        Dim manu, model, userName, computerName, osName, cpu, gpu As String
         Dim ramp As Integer
         Dim perp As Integer
         log("[GetSpecs] Gathering computer information....")
         Dim searcher As New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
         For Each oReturn In searcher.Get()
             manu = (oReturn("manufacturer")).ToString()
-            psr1 = (oReturn("model")).ToString()
+            model = (oReturn("model")).ToString()
             Try
                 ' UserName can come back as Nothing, for example with no interactive logon.
                 ' ToString then throws and the catch supplies "Administrator" instead.
-                psr3 = (oReturn("UserName")).ToString()
+                userName = (oReturn("UserName")).ToString()
             Catch ex As Exception
-                psr3 = "Administrator"
+                userName = "Administrator"
             End Try
-            psr4 = (oReturn("name")).ToString()
+            computerName = (oReturn("name")).ToString()
         Next
         log("[GetSpecs] OS Module loading...")
         Dim os_searcher As New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem")
         For Each oReturn2 In os_searcher.Get()
-            psr2 = (oReturn2("name")).ToString()
+            osName = (oReturn2("name")).ToString()
             ' WMI returns the OS Name as fields separated by "|" with the caption first, so only
             ' the text before the first "|" is kept.
-            psr2 = psr2.Substring(0, psr2.IndexOf("|"))
+            osName = osName.Substring(0, osName.IndexOf("|"))
             OngoingThing.log(".")
         Next
         log("[GetSpecs] Launching GPU / Video Card / Display Adapter module...")
@@ -78,13 +78,13 @@ Partial Public Class CoreSettings
         Next
         log("[GetSpecs] Launching Processor module...")
         Dim procs_searcher As New ManagementObjectSearcher("SELECT * FROM Win32_Processor")
-        os = Nothing
+        cpu = Nothing
         perp = 0
-        ' perp counts Win32_Processor instances while os keeps only the first name. Two instances
+        ' perp counts Win32_Processor instances while cpu keeps only the first name. Two instances
         ' show as "(2) name".
         For Each oReturn4 In procs_searcher.Get
-            If os = Nothing Then
-                os = (oReturn4("name")).ToString()
+            If cpu = Nothing Then
+                cpu = (oReturn4("name")).ToString()
                 perp = 1
             Else
                 perp = perp + 1
@@ -100,22 +100,22 @@ Partial Public Class CoreSettings
         ramp = My.Computer.Info.TotalPhysicalMemory / 1024
         ramp = ramp / 1024
         log("[GetSpecs] Virtual Machine Detection...")
-        ' This re-reads the model into psr1, replacing the value taken in the first query, before
+        ' This re-reads the model, replacing the value taken in the first query, before
         ' the virtual machine checks use it.
         Dim vmsearcher As New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
         For Each oReturn2 In vmsearcher.Get()
-            psr1 = (oReturn2("model")).ToString()
+            model = (oReturn2("model")).ToString()
         Next
-        If psr1.Contains("Virtual Machine") Then
+        If model.Contains("Virtual Machine") Then
             pctype.Text = "Hyper-V Virtual Machine"
             PictureBox13.Image = My.Resources.Hv2
-        ElseIf psr1.Contains("VMware7,1") Then
+        ElseIf model.Contains("VMware7,1") Then
             pctype.Text = "VMware Workstation Virtual Machine"
-        ElseIf psr1.Contains("VMware") Then
+        ElseIf model.Contains("VMware") Then
             pctype.Text = "VMware Virtual Machine"
-        ElseIf psr1.Contains("VirtualBox") Then
+        ElseIf model.Contains("VirtualBox") Then
             pctype.Text = "VirtualBox Virtual Machine"
-        ElseIf psr1.Contains("Wine") Then
+        ElseIf model.Contains("Wine") Then
             pctype.Text = "Wine Environment"
         Else
             log("[GetSpecs] Getting CPU Count...")
@@ -135,10 +135,10 @@ Partial Public Class CoreSettings
         PCSpecs.Clear()
         log("[GetSpecs] Updating...")
         PCSpecs.AppendText(Environment.NewLine & Form1.appname.ToString & " " & Form1.appver & "")
-        PCSpecs.AppendText(Environment.NewLine & psr3 & "  @ " & GetHostName())
-        PCSpecs.AppendText(Environment.NewLine & "CPU          : " & "(" & perp & ") " & os)
+        PCSpecs.AppendText(Environment.NewLine & userName & "  @ " & GetHostName())
+        PCSpecs.AppendText(Environment.NewLine & "CPU          : " & "(" & perp & ") " & cpu)
         PCSpecs.AppendText(Environment.NewLine & "Memory       : " & ramp.ToString & "MB")
-        PCSpecs.AppendText(Environment.NewLine & "OS           : " & psr2)
+        PCSpecs.AppendText(Environment.NewLine & "OS           : " & osName)
         PCSpecs.AppendText(Environment.NewLine & "Screen Res.  : " & GetScreenResolution())
         ' No reply, a failed lookup or an unavailable network is reported as "No internet".
         Try
@@ -151,7 +151,7 @@ Partial Public Class CoreSettings
             PCSpecs.AppendText(Environment.NewLine & "Internet     : No internet")
         End Try
         PCSpecs.AppendText(Environment.NewLine & "Manufacturer : " & manu)
-        PCSpecs.AppendText(Environment.NewLine & "System Model : " & psr1)
+        PCSpecs.AppendText(Environment.NewLine & "System Model : " & model)
         PCSpecs.AppendText(Environment.NewLine & "GPU          : " & gpu)
         PCSpecs.AppendText(Environment.NewLine & "Processiz    : " & GetProcessesCount())
         log("[GetSpecs] Complete.")
