@@ -200,9 +200,7 @@ Partial Public Class CoreSettings
     Private Sub TrackBar1_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar1.Scroll
         ' The same value drives both the opacity and the label. For example, 750 gives opacity
         ' 0.75 and shows "75%".
-        Dim xd As Double = TrackBar1.Value
-        xd = xd / 1000
-        Form1.appopacit = xd
+        Form1.appopacit = TrackBar1.Value / 1000
         Me.Opacity = Form1.appopacit
         Form1.Opacity = Form1.appopacit
         Try
@@ -300,11 +298,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click
-        Dim f As String
-        f = My.User.Name()
         ' Only the exact account name "NT AUTHORITY\SYSTEM" is blocked, and the comparison is
         ' case-sensitive.
-        If f = "NT AUTHORITY\SYSTEM" Then
+        If My.User.Name = "NT AUTHORITY\SYSTEM" Then
             MsgBox("Can't launch SCONFIG under System/NT AUTHORITY due to instability issues.", MsgBoxStyle.Critical)
         Else
             Try
@@ -345,9 +341,9 @@ Partial Public Class CoreSettings
         Dim rand As New confrestzdrp
         rand.ShowDialog()
         ' STRES.RS is read only after the modal dialog has returned.
-        If CBool(STRES.RS) = False Then
+        If STRES.RS = False Then
             MsgBox("F")
-        ElseIf CBool(STRES.RS) = True Then
+        ElseIf STRES.RS = True Then
             MsgBox("T")
         Else
 
@@ -358,12 +354,12 @@ Partial Public Class CoreSettings
     Private Sub Button26_Click(sender As System.Object, e As System.EventArgs) Handles Button26.Click
         STRES.Show()
         Dim rand As New confrestzdrp
-        rand.AppNM = Me.Text.ToString
+        rand.AppNM = Me.Text
         rand.apptp = Button26.Text
         rand.ShowDialog()
-        If CBool(STRES.RS) = False Then
+        If STRES.RS = False Then
 
-        ElseIf CBool(STRES.RS) = True Then
+        ElseIf STRES.RS = True Then
             ' Emptying this file clears the stored opacity that TrackBar1 writes.
             My.Computer.FileSystem.WriteAllText("C:\melsatix\inf\f1ops.dll", "", False)
             successbox.Show()
