@@ -215,8 +215,8 @@ Partial Public Class CoreSettings
 
     Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
         Try
-            Dim iner As New NetAdapters
-            iner.Show()
+            Dim adapters As New NetAdapters
+            adapters.Show()
         Catch ex As Exception
 
         End Try
@@ -338,8 +338,8 @@ Partial Public Class CoreSettings
 
     Private Sub Button30_Click(sender As System.Object, e As System.EventArgs) Handles Button30.Click
         STRES.Show()
-        Dim rand As New confrestzdrp
-        rand.ShowDialog()
+        Dim confirm As New confrestzdrp
+        confirm.ShowDialog()
         ' STRES.RS is read only after the modal dialog has returned.
         If STRES.RS = False Then
             MsgBox("F")
@@ -353,10 +353,10 @@ Partial Public Class CoreSettings
 
     Private Sub Button26_Click(sender As System.Object, e As System.EventArgs) Handles Button26.Click
         STRES.Show()
-        Dim rand As New confrestzdrp
-        rand.AppNM = Me.Text
-        rand.apptp = Button26.Text
-        rand.ShowDialog()
+        Dim confirm As New confrestzdrp
+        confirm.AppNM = Me.Text
+        confirm.apptp = Button26.Text
+        confirm.ShowDialog()
         If STRES.RS = False Then
 
         ElseIf STRES.RS = True Then
@@ -409,9 +409,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button34_Click(sender As System.Object, e As System.EventArgs) Handles Button34.Click
-        Dim qw As New tasklistz
-        qw.Show()
-        qw.BringToFront()
+        Dim taskManager As New tasklistz
+        taskManager.Show()
+        taskManager.BringToFront()
     End Sub
 
     Private Sub Button9_Click(sender As System.Object, e As System.EventArgs)
@@ -461,9 +461,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button9_Click_1(sender As System.Object, e As System.EventArgs)
-        Dim ad As New CheckOnline
-        ad.Show()
-        ad.BringToFront()
+        Dim onlineCheck As New CheckOnline
+        onlineCheck.Show()
+        onlineCheck.BringToFront()
     End Sub
 
     Private Sub CoreSettings_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -476,9 +476,9 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Button43_Click(sender As System.Object, e As System.EventArgs) Handles Button43.Click
-        Dim qe As New resetf1
-        qe.Show()
-        qe.BringToFront()
+        Dim resetDialog As New resetf1
+        resetDialog.Show()
+        resetDialog.BringToFront()
     End Sub
 
     Private Sub Label32_Click(sender As System.Object, e As System.EventArgs)
