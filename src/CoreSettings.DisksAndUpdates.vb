@@ -12,7 +12,6 @@ Partial Public Class CoreSettings
         Try
             driview.Rows.Clear()
             Dim NumberOfDrives As Long
-            Dim DriveInfo() As System.IO.DriveInfo = System.IO.DriveInfo.GetDrives
 
             NumberOfDrives = 0
 
@@ -33,7 +32,7 @@ Partial Public Class CoreSettings
                     cmsize = cmsize / 1024
                     tmsize = tmsize / 1024
 
-                    Dim s$ = "These are separated as there were issues with handling storage over 1PB"
+                    ' These are separated as there were issues with handling storage over 1PB
                     cmsize = cmsize / 1024
                     tmsize = tmsize / 1024
                 Catch ex As Exception
@@ -42,7 +41,7 @@ Partial Public Class CoreSettings
                 End Try
 
                 'Add lines to listview
-                driview.Rows.Insert(0, DriveName$, d.Name, DrvLabl$, cmsize & " GB", CStr(tmsize) & " GB", d.DriveType.ToString)
+                driview.Rows.Insert(0, DriveName$, d.Name, DrvLabl$, cmsize & " GB", tmsize & " GB", d.DriveType.ToString)
                 driview.Sort(driview.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             Next
             OngoingThing.log(prfx$ & "Getting disk information now...done!")

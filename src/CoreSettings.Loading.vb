@@ -135,7 +135,6 @@ Partial Public Class CoreSettings
         Dim logname As String = "[" & appname & "] "
         OngoingThing.log(logname & appname & " is starting up now. The time is " & DateTime.Now)
 
-        Dim pth As String = "c:\sccwgui\programs\"
         Try
             With alas
                 .Text = "Settings"
