@@ -277,19 +277,19 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
-        Dim srch As New fmgrv2_newdir
-        srch.Label1.Text = "Core Settings // Rename Computer"
-        srch.Label2.Text = "Type a new computer hostname:"
-        srch.TextBox1.Text = My.Computer.Name
-        srch.ShowDialog()
-        If srch.gotnm = "declined" Then
+        Dim nameDialog As New fmgrv2_newdir
+        nameDialog.Label1.Text = "Core Settings // Rename Computer"
+        nameDialog.Label2.Text = "Type a new computer hostname:"
+        nameDialog.TextBox1.Text = My.Computer.Name
+        nameDialog.ShowDialog()
+        If nameDialog.gotnm = "declined" Then
         Else
-            If srch.gotnm = My.Computer.Name Then
+            If nameDialog.gotnm = My.Computer.Name Then
             Else
                 Try
-                    OngoingThing.log("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + srch.gotnm.ToString + " /force")
-                    If System.Text.RegularExpressions.Regex.IsMatch(srch.gotnm.ToString, "^[A-Za-z0-9-]{1,63}$") Then
-                        Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + srch.gotnm.ToString + " /force")
+                    OngoingThing.log("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + nameDialog.gotnm.ToString + " /force")
+                    If System.Text.RegularExpressions.Regex.IsMatch(nameDialog.gotnm.ToString, "^[A-Za-z0-9-]{1,63}$") Then
+                        Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + nameDialog.gotnm.ToString + " /force")
                     Else
                         OngoingThing.log("[RenameComputer] The new hostname may only contain letters, digits and hyphens.")
                     End If
