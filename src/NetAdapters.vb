@@ -16,7 +16,7 @@ Public Class NetAdapters
         End If
     End Sub
 
-    Private Sub fmgrv2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub NetAdapters_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Any error here is ignored so that it cannot stop the form from closing.
             Form1.ToolStrip2.Items.Remove(alas)
@@ -62,8 +62,7 @@ Public Class NetAdapters
             If My.Computer.FileSystem.FileExists("C:\melsatix\inf\f1ops.dll") Then
                 ' The file text must parse as a Double. Any other text throws, the Catch ignores
                 ' it, and the opacity stays at its default.
-                Dim a As Double = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
-                Me.Opacity = a
+                Me.Opacity = My.Computer.FileSystem.ReadAllText("C:\melsatix\inf\f1ops.dll")
             Else
                 Me.Opacity = Form1.appopacit
             End If
@@ -113,18 +112,18 @@ Public Class NetAdapters
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")
                 ' IPv6 entries are skipped and each other entry overwrites addr, so the last IPv4
                 ' address in the collection is shown.
-                For Each v6 In details
+                For Each unicast In details
                     Debug.WriteLine("[NetAdapters] Checking adapter...")
-                    If v6.Address.ToString.Contains(":") Then
+                    If unicast.Address.ToString.Contains(":") Then
                         Continue For
-                    ElseIf v6.Address.ToString.Contains("::") Then
+                    ElseIf unicast.Address.ToString.Contains("::") Then
                         Continue For
-                    ElseIf v6.Address.ToString.Contains("fe80") Then
+                    ElseIf unicast.Address.ToString.Contains("fe80") Then
                         Continue For
-                    ElseIf v6.Address.ToString.Contains("fe80::5efe:") Then
+                    ElseIf unicast.Address.ToString.Contains("fe80::5efe:") Then
                         Continue For
                     Else
-                        addr = v6.Address.ToString
+                        addr = unicast.Address.ToString
                     End If
                 Next
                 ' String.Replace with Nothing as the new value deletes every occurrence of the
@@ -184,10 +183,10 @@ Public Class NetAdapters
             ' The rows are sorted by Name ascending, so the order stays stable across refreshes.
             DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Catch ex As Exception
-            Dim cash As New AppCrash
-            cash.Tag = "Network Adapters"
-            cash.TextBox1.Text = cash.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message.ToString
-            cash.Show()
+            Dim crash As New AppCrash
+            crash.Tag = "Network Adapters"
+            crash.TextBox1.Text = crash.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message.ToString
+            crash.Show()
         End Try
     End Sub
 
