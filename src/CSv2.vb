@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Resources
 Public Class CSv2
     Private Sub CSv2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Size = New Point(783, 550)
+        Me.Size = New Size(783, 550)
         TabControl1.Location = New Point(-6, 34)
         Me.Text = "CSv2 (infdev CoreSettings App)"
         ' Always open on the Main page, whatever tab the designer last saved as selected.
