@@ -87,12 +87,12 @@ Public Class NetAdapters
             Debug.WriteLine("[NetAdapters] Cleared database. RNA in progress...")
             Dim adapters As NetworkInterface() = NetworkInterface.GetAllNetworkInterfaces()
             Debug.WriteLine("[NetAdapters] Getting network interfaces...")
-            For Each sp In adapters
+            For Each adapter In adapters
                 Debug.WriteLine("[NetAdapters] Detect NIC...")
                 ' NetworkInterface.Speed is a Long in bits per second. Here it goes to text, is
                 ' divided as a Double and is turned back into text. For example, 100000000 becomes
                 ' "100" and then "100 Mbps".
-                Dim spd As String = sp.Speed
+                Dim spd As String = adapter.Speed
                 Debug.WriteLine("[NetAdapters] Calculating speed...")
                 spd = spd / 1000000
                 spd = spd & " Mbps"
@@ -108,7 +108,7 @@ Public Class NetAdapters
                 ' An adapter with no IPv4 address is listed with an empty address.
                 Dim addr As String = ""
                 Debug.WriteLine("[NetAdapters] Gathering IP information...")
-                Dim details As UnicastIPAddressInformationCollection = sp.GetIPProperties.UnicastAddresses
+                Dim details As UnicastIPAddressInformationCollection = adapter.GetIPProperties.UnicastAddresses
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")
                 ' IPv6 entries are skipped and each other entry overwrites addr, so the last IPv4
                 ' address in the collection is shown.
@@ -139,45 +139,45 @@ Public Class NetAdapters
                 ' description matches must come before the general "Gigabit" match. The Ethernet
                 ' type checks come only after all description checks, so a VMware adapter that
                 ' reports Ethernet is labelled "VMware Virtual Adapter".
-                If sp.NetworkInterfaceType = NetworkInterfaceType.GigabitEthernet Then
+                If adapter.NetworkInterfaceType = NetworkInterfaceType.GigabitEthernet Then
                     ' Inserting at row 0 reverses the enumeration order, but the sort after the
                     ' loop decides the final order anyway.
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Gigabit Ethernet", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("Realtek PCIe GBE Family Controller") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Gigabit Ethernet Adapter (Realtek)", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("Microsoft Network Adapter Multiplexor Driver") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Microsoft Network Team Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("ISATAP") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Virtual ISATAP/Tunnel Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("IPoIB") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "IP over Infiniband Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("Gigabit") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Gigabit Ethernet Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("VirtualBox") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "VirtualBox Virtual Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("VMware") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "VMware Virtual Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("IBM USB Remote NDIS Network Device") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "IBM RAC Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.Description.Contains("Microsoft Hyper-V Network Adapter") Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Hyper-V Virtual Network Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.Ethernet Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "10/100 Ethernet", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.Ethernet3Megabit Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "3Mbps Ethernet", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.FastEthernetFx Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "10/100 Ethernet over Fiber", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.FastEthernetT Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "10/100 Ethernet Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "802.11 WiFi Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.Fddi Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Fiber Network Adapter", spd, sp.OperationalStatus.ToString, addr)
-                ElseIf sp.NetworkInterfaceType = NetworkInterfaceType.Loopback Then
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Virtual Loopback Adapter", spd, sp.OperationalStatus.ToString, addr)
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Gigabit Ethernet", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("Realtek PCIe GBE Family Controller") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Gigabit Ethernet Adapter (Realtek)", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("Microsoft Network Adapter Multiplexor Driver") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Microsoft Network Team Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("ISATAP") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Virtual ISATAP/Tunnel Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("IPoIB") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "IP over Infiniband Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("Gigabit") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Gigabit Ethernet Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("VirtualBox") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "VirtualBox Virtual Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("VMware") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "VMware Virtual Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("IBM USB Remote NDIS Network Device") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "IBM RAC Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.Description.Contains("Microsoft Hyper-V Network Adapter") Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Hyper-V Virtual Network Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.Ethernet Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "10/100 Ethernet", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.Ethernet3Megabit Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "3Mbps Ethernet", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.FastEthernetFx Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "10/100 Ethernet over Fiber", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.FastEthernetT Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "10/100 Ethernet Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "802.11 WiFi Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.Fddi Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Fiber Network Adapter", spd, adapter.OperationalStatus.ToString, addr)
+                ElseIf adapter.NetworkInterfaceType = NetworkInterfaceType.Loopback Then
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Virtual Loopback Adapter", spd, adapter.OperationalStatus.ToString, addr)
                 Else
                     Debug.WriteLine("[NetAdapters] Unknown adapter...")
-                    DataGridView1.Rows.Insert(0, sp.Name.ToString, sp.Description.ToString, "Unknown Network Adapter", spd, sp.OperationalStatus.ToString, addr)
+                    DataGridView1.Rows.Insert(0, adapter.Name.ToString, adapter.Description.ToString, "Unknown Network Adapter", spd, adapter.OperationalStatus.ToString, addr)
                 End If
             Next
             ' The rows are sorted by Name ascending, so the order stays stable across refreshes.
