@@ -12,7 +12,6 @@ Partial Public Class CoreSettings
         Try
             driview.Rows.Clear()
             Dim NumberOfDrives As Long
-            Dim DriveInfo() As System.IO.DriveInfo = System.IO.DriveInfo.GetDrives
 
             NumberOfDrives = 0
 
@@ -33,7 +32,7 @@ Partial Public Class CoreSettings
                     cmsize = cmsize / 1024
                     tmsize = tmsize / 1024
 
-                    Dim s$ = "These are separated as there were issues with handling storage over 1PB"
+                    ' These are separated as there were issues with handling storage over 1PB
                     cmsize = cmsize / 1024
                     tmsize = tmsize / 1024
                 Catch ex As Exception
@@ -42,7 +41,7 @@ Partial Public Class CoreSettings
                 End Try
 
                 'Add lines to listview
-                driview.Rows.Insert(0, DriveName$, d.Name, DrvLabl$, cmsize & " GB", CStr(tmsize) & " GB", d.DriveType.ToString)
+                driview.Rows.Insert(0, DriveName$, d.Name, DrvLabl$, cmsize & " GB", tmsize & " GB", d.DriveType.ToString)
                 driview.Sort(driview.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             Next
             OngoingThing.log(prfx$ & "Getting disk information now...done!")
@@ -278,19 +277,19 @@ Partial Public Class CoreSettings
     End Sub
 
     Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
-        Dim srch As New fmgrv2_newdir
-        srch.Label1.Text = "Core Settings // Rename Computer"
-        srch.Label2.Text = "Type a new computer hostname:"
-        srch.TextBox1.Text = My.Computer.Name
-        srch.ShowDialog()
-        If srch.gotnm = "declined" Then
+        Dim nameDialog As New fmgrv2_newdir
+        nameDialog.Label1.Text = "Core Settings // Rename Computer"
+        nameDialog.Label2.Text = "Type a new computer hostname:"
+        nameDialog.TextBox1.Text = My.Computer.Name
+        nameDialog.ShowDialog()
+        If nameDialog.gotnm = "declined" Then
         Else
-            If srch.gotnm = My.Computer.Name Then
+            If nameDialog.gotnm = My.Computer.Name Then
             Else
                 Try
-                    OngoingThing.log("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + srch.gotnm.ToString + " /force")
-                    If System.Text.RegularExpressions.Regex.IsMatch(srch.gotnm.ToString, "^[A-Za-z0-9-]{1,63}$") Then
-                        Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + srch.gotnm.ToString + " /force")
+                    OngoingThing.log("[Rename Computer] Starting netdom renamecomputer %computername% /newname " + nameDialog.gotnm.ToString + " /force")
+                    If System.Text.RegularExpressions.Regex.IsMatch(nameDialog.gotnm.ToString, "^[A-Za-z0-9-]{1,63}$") Then
+                        Process.Start("netdom", "renamecomputer " + My.Computer.Name + " /newname " + nameDialog.gotnm.ToString + " /force")
                     Else
                         OngoingThing.log("[RenameComputer] The new hostname may only contain letters, digits and hyphens.")
                     End If
