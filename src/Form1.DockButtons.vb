@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     'Required by the Windows Form Designer
 
-    Private Sub ToolStripMenuItem9_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
         ' Each click opens a new CheckOnline window. It is brought to the front once but does not
         ' stay above other windows.
         With New CheckOnline
@@ -35,7 +35,7 @@ Partial Public Class Form1
         applauncher.ForeColor = Color.White
     End Sub
 
-    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles thememgrdock.Click
+    Private Sub thememgrdock_Click(sender As Object, e As EventArgs) Handles thememgrdock.Click
 
     End Sub
 

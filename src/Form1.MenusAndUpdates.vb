@@ -59,7 +59,7 @@ Partial Public Class Form1
         Process.Start("cmd")
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles netchecker.Tick
+    Private Sub netchecker_Tick(sender As Object, e As EventArgs) Handles netchecker.Tick
         Try
             If My.Computer.Network.IsAvailable Then
                 If My.Computer.Network.Ping("www.google.com") Then
@@ -320,7 +320,7 @@ Partial Public Class Form1
         csv2menu.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ModularityMenu_TaskManager.Click
+    Private Sub ModularityMenu_TaskManager_Click(sender As Object, e As EventArgs) Handles ModularityMenu_TaskManager.Click
         Dim taskmgrhndlr As String = ModularityAppsDir & "tasklistz.ckpg"
         Try
             If ICEngine.CheckForFile(taskmgrhndlr) = True Then
@@ -340,7 +340,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         If Me.Opacity = 0.85 Then
         Else
