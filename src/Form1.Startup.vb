@@ -22,7 +22,7 @@ Partial Public Class Form1
     Public UnsignedAppCrashTag As String = "F1 runtime Application"
     Public unsignedAppCrashLog As String = "An error occurred but the exception was Not received."
     Public isVM As Boolean = False
-    Public tStop As Integer = 0
+    Public dockwatchCount As Integer = 0
     Public curdocks As List(Of String) = New List(Of String)
     Public showAppsOnTaskbar As Boolean = False
     Public privatebuild As Boolean = True
@@ -198,10 +198,10 @@ Partial Public Class Form1
         guestaccount = True
         Me.log("[F1] Calling BStrap to initiate init process, speed enhancement fix 07/03/2020")
         Me.log("[F1] bstrap start time: " + Date.Now)
-        Dim bssss As New bstrap
+        Dim bootstrap As New bstrap
         ' ShowDialog blocks here until the bootstrap form closes, so everything below waits for
         ' it.
-        bssss.ShowDialog()
+        bootstrap.ShowDialog()
 
         Me.log("[" + My.Application.Info.AssemblyName + "] [F1] ")
 
@@ -232,38 +232,38 @@ Partial Public Class Form1
         Me.log("[F1] Performing Virtual Machine Check....")
         ' The disVM.cgui marker only hides the VM warning window; isVM is still set when a
         ' hypervisor model is found.
-        Dim xrx As Boolean = True
+        Dim showVMWarning As Boolean = True
         If My.Computer.FileSystem.FileExists("c:\melsatix\disVM.cgui") Then
-            xrx = False
+            showVMWarning = False
         Else
-            xrx = True
+            showVMWarning = True
         End If
         Me.log("[F1] Checking Win32 api now...")
-        Dim fin As String = "Nothing"
+        Dim model As String = "Nothing"
         Dim vmb As New vboxwarning
         Dim searcher As New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
         For Each os As ManagementBaseObject In searcher.Get()
             ' Only the model of the last returned object is kept. If the query returns nothing,
-            ' fin stays "Nothing" and matches no branch below.
-            fin = os("model").ToString
+            ' model stays "Nothing" and matches no branch below.
+            model = os("model").ToString
             Me.log("[F1] Gathering information...")
         Next
-        If fin.Contains("Virtual Machine") Then
+        If model.Contains("Virtual Machine") Then
             vmb.Text = vmb.Text + " | Hyper-V"
             isVM = True
 
             Me.log("[F1] VMdetect, Hyper-V")
-        ElseIf fin.Contains("VirtualBox") Then
+        ElseIf model.Contains("VirtualBox") Then
             vmb.Text = vmb.Text + " | VirtualBox Virtual Machine"
             isVM = True
 
             Me.log("[F1] VMdetect, VirtualBox")
-        ElseIf fin.Contains("VMware7,1") Then
+        ElseIf model.Contains("VMware7,1") Then
             vmb.Text = vmb.Text + " | VMware Workstation Virtual Machine"
             isVM = True
 
             Me.log("[F1] VMdetect, Vmware Workstation")
-        ElseIf fin.Contains("VMware") Then
+        ElseIf model.Contains("VMware") Then
             vmb.Text = vmb.Text + " | VMware Virtual Machine"
             vmb.TopMost = True
             isVM = True
@@ -273,7 +273,7 @@ Partial Public Class Form1
         End If
         Me.log("[F1] VMdetect Complete.")
         If isVM = True Then
-            If xrx = True Then
+            If showVMWarning = True Then
                 vmb.TopMost = True
                 vmb.Show()
             Else
@@ -292,10 +292,10 @@ Partial Public Class Form1
             Dim dumpyn As Boolean = False
             ' Any process whose name appears anywhere in this exclusion text is skipped, including
             ' names that are only part of a longer entry.
-            Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
-            Dim ie As Diagnostics.Process
-            For Each ie In System.Diagnostics.Process.GetProcesses
-                If txtx.Contains(ie.ProcessName.ToString) Then
+            Dim excludedProcs As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
+            Dim proc As Diagnostics.Process
+            For Each proc In System.Diagnostics.Process.GetProcesses
+                If excludedProcs.Contains(proc.ProcessName) Then
                     'Don't add entry.
                 Else
 
@@ -309,20 +309,20 @@ Partial Public Class Form1
                             Catch
 
                             End Try
-                            If ctl.text.ToString = ie.ProcessName.ToString Then
+                            If ctl.text.ToString = proc.ProcessName Then
                                 present = True
                             End If
                         Next
                         If present = False Then
 
-                            Dim tzsd As New ToolStripButton
-                            With tzsd
-                                .Text = ie.ProcessName.ToString
+                            Dim dockButton As New ToolStripButton
+                            With dockButton
+                                .Text = proc.ProcessName
                                 .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
-                                .Tag = ie.ProcessName.ToString
+                                .Tag = proc.ProcessName
                             End With
-                            ToolStrip1.Items.Add(tzsd)
-                            AddHandler tzsd.Click, AddressOf alas_click
+                            ToolStrip1.Items.Add(dockButton)
+                            AddHandler dockButton.Click, AddressOf alas_click
 
                         End If
                     Catch ex As Exception
@@ -331,11 +331,11 @@ Partial Public Class Form1
                 End If
 
             Next
-            ' tStop is not reset here, so the numbers continue from any earlier count;
+            ' dockwatchCount is not reset here, so the numbers continue from any earlier count;
             ' updateDockWatch resets it first.
-            For Each zx As Object In ToolStrip1.Items
-                tStop = tStop + 1
-                dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & tStop & "]" & zx.Text.ToString)
+            For Each item As Object In ToolStrip1.Items
+                dockwatchCount = dockwatchCount + 1
+                dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & dockwatchCount & "]" & item.Text.ToString)
             Next
 
         Else
@@ -407,11 +407,11 @@ Partial Public Class Form1
 
     Public Sub updateDockWatch()
         ' Resetting first makes the listing number ToolStrip4 items from 1 on each call.
-        tStop = 0
+        dockwatchCount = 0
         dockwatch.TextBox1.Clear()
-        For Each zx As Object In ToolStrip4.Items
-            tStop = tStop + 1
-            dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & tStop & "]" & zx.Text.ToString)
+        For Each item As Object In ToolStrip4.Items
+            dockwatchCount = dockwatchCount + 1
+            dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & dockwatchCount & "]" & item.Text.ToString)
         Next
     End Sub
 
@@ -445,13 +445,13 @@ Partial Public Class Form1
                         curdocks.Add(ctl.text.ToString)
                     End If
                 Next
-                Dim srcx2 As Integer = 0
+                Dim skippedItems As Integer = 0
                 For Each ctl As Object In ToolStrip4.Items
                     Try
                         ' The counter reaches 13 only after thirteen items, so the first 13 items
                         ' of ToolStrip4 are never looked up by process name; the lookup starts at
                         ' the 14th item.
-                        If srcx2 > 12 Then
+                        If skippedItems > 12 Then
                             Dim procz() As Process = Process.GetProcessesByName(ctl.text)
                             If procz.Count > 0 Then
 
@@ -464,7 +464,7 @@ Partial Public Class Form1
 
                             End If
                         Else
-                            srcx2 = srcx2 + 1
+                            skippedItems = skippedItems + 1
                         End If
                     Catch ex As Exception
 
@@ -474,8 +474,8 @@ Partial Public Class Form1
                     log("detect")
                     ' The file is read again for every process on every tick. If it is missing,
                     ' the read throws and the Catch below shows the crash dialog.
-                    Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
-                    If txtx.Contains(prox.ProcessName.ToString) Then
+                    Dim excludedProcs As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
+                    If excludedProcs.Contains(prox.ProcessName) Then
                         'Do nothing
                     Else
                         If curdocks.Contains(prox.ProcessName.ToString) Then 'Check if its already in the taskbar.
@@ -498,11 +498,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub alas_click(sender As Object, e As EventArgs)
-        Dim sdf As New taskzchooseact
+        Dim chooser As New taskzchooseact
         ' For a ToolStripItem, ToString gives its Text, which here is the process name set when
         ' the button was made.
-        sdf.Tag = sender.ToString
-        sdf.Show()
+        chooser.Tag = sender.ToString
+        chooser.Show()
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -519,8 +519,8 @@ Partial Public Class Form1
 
         ElseIf STRES.RS = True Then
             ' Only Yes ends the program. No and Cancel fall through to closing STRES.
-            Dim yfhui As Integer = MsgBox("Are you sure you want to close TalneVia?", MsgBoxStyle.YesNoCancel)
-            If yfhui = MsgBoxResult.Yes Then
+            Dim answer As Integer = MsgBox("Are you sure you want to close TalneVia?", MsgBoxStyle.YesNoCancel)
+            If answer = MsgBoxResult.Yes Then
                 End
             Else
 
