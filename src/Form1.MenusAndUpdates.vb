@@ -215,7 +215,7 @@ Partial Public Class Form1
 
     Private Sub AceyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AceyToolStripMenuItem.Click
         Dim aceywarning As Integer = MsgBox("Are you sure you want to enable ACEY?" & Environment.NewLine & "This is highly NOT recommended if you don't know what you are doing!", MsgBoxStyle.YesNoCancel, "Acey")
-        If aceywarning = 6 Then
+        If aceywarning = MsgBoxResult.Yes Then
             My.Computer.FileSystem.WriteAllText("c:\sccwgui\acey.dll", "true", False)
         Else
 
@@ -285,13 +285,13 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         STRES.Show()
-        Dim countdwnz As New confrestzdrp()
-        countdwnz.AppNM = Me.Text.ToString
-        countdwnz.apptp = "Reload TalneVia"
-        countdwnz.ShowDialog()
+        Dim confirm As New confrestzdrp()
+        confirm.AppNM = Me.Text
+        confirm.apptp = "Reload TalneVia"
+        confirm.ShowDialog()
 
-        If CBool(STRES.RS) = False Then
-        ElseIf CBool(STRES.RS) = True Then
+        If STRES.RS = False Then
+        ElseIf STRES.RS = True Then
             Try
                 Application.Restart()
 

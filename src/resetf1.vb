@@ -9,10 +9,10 @@ Public Class resetf1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         STRES.Show()
-        Dim countdwnz As New confrestzdrp()
-        countdwnz.AppNM = Me.Text.ToString
-        countdwnz.apptp = "Reload TalneVia"
-        countdwnz.ShowDialog()
+        Dim confirm As New confrestzdrp()
+        confirm.AppNM = Me.Text
+        confirm.apptp = "Reload TalneVia"
+        confirm.ShowDialog()
         If STRES.RS = True Then
             Try
                 Application.Restart()
