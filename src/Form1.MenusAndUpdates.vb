@@ -195,7 +195,7 @@ Partial Public Class Form1
         Dim yValue As Integer = My.Computer.Screen.Bounds.Height - 40
         Dim xValue As Integer = My.Computer.Screen.Bounds.Width
         Me.Location = New System.Drawing.Point(0, yValue)
-        Me.Size = New Point(xValue, 40)
+        Me.Size = New Size(xValue, 40)
         Me.ToolStrip1.Size = Me.Size
         Me.TopMost = True
         Me.BringToFront()

@@ -210,7 +210,7 @@ Partial Public Class Form1
         Dim h As Integer = My.Computer.Screen.Bounds.Height - 40
         Dim w As Integer = My.Computer.Screen.Bounds.Width
         Me.Location = New Point(0, h)
-        Me.Size = New Drawing.Point(w, 40)
+        Me.Size = New Size(w, 40)
         ToolStrip1.Size = Me.Size
         Me.TopMost = True
         Me.BringToFront()
@@ -378,8 +378,8 @@ Partial Public Class Form1
         OngoingThing.log("[F1] Initial Startup Phase complete. Startup Monitor will remain present until crucial services have finished starting...")
         ' This pins the current size as the maximum, so the bar cannot grow beyond the width and
         ' height set above.
-        Me.MaximumSize = New Point(Me.Size.Width, Me.Size.Height)
-        TableLayoutPanel1.MaximumSize = New Point(Me.Size.Width, 100)
+        Me.MaximumSize = New Size(Me.Size.Width, Me.Size.Height)
+        TableLayoutPanel1.MaximumSize = New Size(Me.Size.Width, 100)
 
         ' The antivirus icon depends on whether a process named MsMpEng is running at this moment
         ' in startup.
