@@ -184,19 +184,17 @@ Module ICEngine
         Try
             'COMPUTER SYSTEM REFINEMENT
             Dim MyCompSpecs As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem") ' Win32_ComputerSystem class
+            Dim MyCompManufacturer As String = "undetermined"
             Dim MyCompModel As String = "undetermined"
-            Dim MyCompSpecAddOn As String = "undetermined"
-            Dim MyCompOS As String = "undetermined"
-            Dim MyCompOSVer As String = "undetermined"
             Dim mo As System.Management.ManagementBaseObject
             For Each mo In MyCompSpecs.Get()
-                MyCompModel = mo("manufacturer").ToString
-                MyCompSpecAddOn = mo("model").ToString
+                MyCompManufacturer = mo("manufacturer").ToString
+                MyCompModel = mo("model").ToString
             Next
-            If MyCompModel.ToString = "The Wine Project" Then
+            If MyCompManufacturer = "The Wine Project" Then
                 winepoints = winepoints + 1
             End If
-            If MyCompSpecAddOn.ToString = "Wine" Then
+            If MyCompModel = "Wine" Then
                 winepoints = winepoints + 1
             End If
             'OS REFINEMENT
@@ -221,9 +219,9 @@ Module ICEngine
             End If
             Dim MyCompDev As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem") ' Win32_ComputerSystem class
             For Each mo In MyCompDev.Get()
-                MyCompSpecAddOn = mo("model").ToString
+                MyCompModel = mo("model").ToString
             Next
-            If MyCompSpecAddOn.Contains("Wine") Then winepoints = winepoints + 1
+            If MyCompModel.Contains("Wine") Then winepoints = winepoints + 1
             If winepoints > 3 Then 'THEY ARE USING WINE.
                 Return True
             Else
@@ -239,19 +237,17 @@ Module ICEngine
         Try
             'COMPUTER SYSTEM REFINEMENT
             Dim MyCompSpecs As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem") ' Win32_ComputerSystem class
+            Dim MyCompManufacturer As String = "undetermined"
             Dim MyCompModel As String = "undetermined"
-            Dim MyCompSpecAddOn As String = "undetermined"
-            Dim MyCompOS As String = "undetermined"
-            Dim MyCompOSVer As String = "undetermined"
             Dim mo As System.Management.ManagementBaseObject
             For Each mo In MyCompSpecs.Get()
-                MyCompModel = mo("manufacturer").ToString
-                MyCompSpecAddOn = mo("model").ToString
+                MyCompManufacturer = mo("manufacturer").ToString
+                MyCompModel = mo("model").ToString
             Next
-            If MyCompModel.ToString = "The Wine Project" Then
+            If MyCompManufacturer = "The Wine Project" Then
                 winepoints = winepoints + 1
             End If
-            If MyCompSpecAddOn.ToString = "Wine" Then
+            If MyCompModel = "Wine" Then
                 winepoints = winepoints + 1
             End If
             'OS REFINEMENT
@@ -276,9 +272,9 @@ Module ICEngine
             End If
             Dim MyCompDev As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem") ' Win32_ComputerSystem class
             For Each mo In MyCompDev.Get()
-                MyCompSpecAddOn = mo("model").ToString
+                MyCompModel = mo("model").ToString
             Next
-            If MyCompSpecAddOn.Contains("Wine") Then winepoints = winepoints + 1
+            If MyCompModel.Contains("Wine") Then winepoints = winepoints + 1
             If winepoints > 3 Then 'THEY ARE USING WINE.
                 Return winepoints
             Else
