@@ -2,8 +2,8 @@ Public Class bstrap
     ''' <summary>
     ''' Increment stops at Maximum, so extra steps cannot overflow the bar.
     ''' </summary>
-    Public Sub inc(Optional ByVal e As Integer = 1)
-        ProgressBar1.Increment(e)
+    Public Sub inc(Optional ByVal steps As Integer = 1)
+        ProgressBar1.Increment(steps)
     End Sub
     Public Sub pc(Optional ByVal stat As String = "NR")
         POSTCODE.Text = stat
@@ -65,8 +65,8 @@ Public Class bstrap
 
             End Try
             ' c:\melsatix\logonui.exe is started only when no process named TalneVia is running.
-            Dim beep = Process.GetProcessesByName("TalneVia")
-            If beep.Count > 0 Then
+            Dim running = Process.GetProcessesByName("TalneVia")
+            If running.Count > 0 Then
                 '' yes, this is redundent. But it is MUCH easier to debug this way.
             Else
                 Try
@@ -168,8 +168,8 @@ Public Class bstrap
                                 cs("Detected incompatible WINE application: cguiwp32. Reporting ERROR now.")
                                 ICEngine.TriggerWINEIncompatibility()
                             Else
-                                Dim beep = Process.GetProcessesByName("cguiwp32")
-                                If beep.Count > 0 Then
+                                Dim running = Process.GetProcessesByName("cguiwp32")
+                                If running.Count > 0 Then
                                 Else
                                     ' The helper is not started when already running or under a
                                     ' debugger.
@@ -212,34 +212,34 @@ Public Class bstrap
     ''' </summary>
     Function initFS()
         '' FS Init
-        Dim ftp, ftp2, ftpp As String
-        ftp = "c:\melsatix"
-        ftp2 = "c:\melsatix\programs"
-        ftpp = "c:\melsatix\programs\"
+        Dim rootDir, programsDir, programsPrefix As String
+        rootDir = "c:\melsatix"
+        programsDir = "c:\melsatix\programs"
+        programsPrefix = "c:\melsatix\programs\"
 
         ' Parents are listed before their children. A folder that fails is logged and the loop
         ' moves on.
-        Dim SCflst As String() = {ftp, _
+        Dim SCflst As String() = {rootDir, _
           "c:\melsatix\aps", _
           "c:\melsatix\events", _
           "c:\melsatix\inf", _
           "c:\melsatix\inst", _
           "c:\melsatix\wallpapers", _
-          ftp2, _
-          ftpp & "bstrap", _
-          ftpp & "f1", _
-          ftpp & "f1\dock", _
-          ftpp & "f1\dock\policy", _
-          ftpp & "OnlineUpdates", _
-          ftpp & "tasklistz", _
-          ftpp & "coresettings", _
-          ftpp & "themeEngine", _
-          ftpp & "MyCloudLillith", _
-          ftpp & "CLPEnterprise", _
-          ftpp & "AutomaticUpdates", _
-          ftpp & "fmgrv2", _
-          ftpp & "fmgrv2\locs", _
-          ftpp & "sowarn"}
+          programsDir, _
+          programsPrefix & "bstrap", _
+          programsPrefix & "f1", _
+          programsPrefix & "f1\dock", _
+          programsPrefix & "f1\dock\policy", _
+          programsPrefix & "OnlineUpdates", _
+          programsPrefix & "tasklistz", _
+          programsPrefix & "coresettings", _
+          programsPrefix & "themeEngine", _
+          programsPrefix & "MyCloudLillith", _
+          programsPrefix & "CLPEnterprise", _
+          programsPrefix & "AutomaticUpdates", _
+          programsPrefix & "fmgrv2", _
+          programsPrefix & "fmgrv2\locs", _
+          programsPrefix & "sowarn"}
         For lp = 0 To SCflst.Length - 1
             cs("[BSTRAP] [initFS] Checking " & SCflst(lp).ToString)
             Debug.WriteLine("[bstrap] [initFS] Checking " & SCflst(lp).ToString)
@@ -257,11 +257,11 @@ Public Class bstrap
         cs("[BSTRAP] [initFS] Checking for AUP policy....")
         ' An existing policy file is left as it is. The default is written only when the file is
         ' missing.
-        If My.Computer.FileSystem.FileExists(ftpp & "AutomaticUpdates\policy.cgui") Then
+        If My.Computer.FileSystem.FileExists(programsPrefix & "AutomaticUpdates\policy.cgui") Then
             cs("[BSTRAP] [initFS] In place already...")
         Else
             Try
-                My.Computer.FileSystem.WriteAllText(ftpp & "AutomaticUpdates\policy.cgui", "DisableChecker=false", False)
+                My.Computer.FileSystem.WriteAllText(programsPrefix & "AutomaticUpdates\policy.cgui", "DisableChecker=false", False)
                 cs("[BSTRAP] [initFS] Not in place, created.")
             Catch ex As Exception
                 cs("[BSTRAP] [initFS] Failed to create.")
