@@ -10,10 +10,10 @@ Partial Public Class Form1
 
     Private loglocation As String = "C:\melsatix\CGUI-Backend.log"
     Public isdevmode As Boolean = False
-    Public guestaccount As [Object] = False
-    Public appname As [Object] = "MELSATIX "
-    Public appver As [Object] = "v1.2.4 Series | B123647 Base"
-    Public isdevbuild As [Object] = False
+    Public guestaccount As Object = False
+    Public appname As Object = "MELSATIX "
+    Public appver As Object = "v1.2.4 Series | B123647 Base"
+    Public isdevbuild As Object = False
     Public disableIE As Boolean = False
     Public appopacit As Double = 1
     Public curres As String = ""
@@ -47,7 +47,7 @@ Partial Public Class Form1
     ''' This never throws. It returns False when the write fails. Each entry starts with a newline,
     ''' so entries are appended one per line.
     ''' </summary>
-    Public Function log(ByVal text As String) As [Object]
+    Public Function log(ByVal text As String) As Object
         Try
             My.Computer.FileSystem.WriteAllText(loglocation.ToString, Environment.NewLine + "[CGUI] [F1] " + text, True)
             Return True
@@ -90,7 +90,7 @@ Partial Public Class Form1
     ''' This returns False both when the file is absent and when the check throws. On a throw it
     ''' records the error in the crash fields but does not show the dialog.
     ''' </summary>
-    Public Function CheckForFile(ByVal Path2File As String) As [Object]
+    Public Function CheckForFile(ByVal Path2File As String) As Object
         Try
             If My.Computer.FileSystem.FileExists(Path2File.ToString) = True Then
                 Return True

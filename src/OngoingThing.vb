@@ -6,7 +6,7 @@ Public Class OngoingThing
     ''' <summary>
     ''' Appends the text as a new line. Returns False when the append fails, True otherwise.
     ''' </summary>
-    Public Function log(ByVal text As String) As [Object]
+    Public Function log(ByVal text As String) As Object
         Try
             TextBox1.AppendText(text & Environment.NewLine)
             Return True

@@ -49,11 +49,11 @@ Module modularity
     Public Function loadwDLL(ByVal f2l As String, ByVal startref As String) As Object
         Try
             ' Load the assembly from file.
-            Dim SourceFile As [Assembly] = [Assembly].LoadFrom(f2l.ToString)
+            Dim SourceFile As Assembly = Assembly.LoadFrom(f2l.ToString)
             ' Get the startup class from the assembly.
-            Dim _type As Type = SourceFile.[GetType](startref & ".Class1")
+            Dim _type As Type = SourceFile.GetType(startref & ".Class1")
             ' Create instance
-            Dim _class As [Object] = Activator.CreateInstance(_type)
+            Dim _class As Object = Activator.CreateInstance(_type)
             ' Call function "loader"
             _class.loader()
             Return True
