@@ -6,7 +6,6 @@ Public Class F1AutomatedDockApp
     Public processname As String = Nothing
 
     Dim alas As New ToolStripButton
-    Dim privAlas As New ToolStripButton
 
     ''' <summary>
     ''' Polls every 5000 ms. Once no process with this name is left, the button is removed and the

@@ -242,10 +242,10 @@ Partial Public Class Form1
         Dim model As String = "Nothing"
         Dim vmb As New vboxwarning
         Dim searcher As New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
-        For Each os As ManagementBaseObject In searcher.Get()
+        For Each computer As ManagementBaseObject In searcher.Get()
             ' Only the model of the last returned object is kept. If the query returns nothing,
             ' model stays "Nothing" and matches no branch below.
-            model = os("model").ToString
+            model = computer("model").ToString
             Me.log("[F1] Gathering information...")
         Next
         If model.Contains("Virtual Machine") Then

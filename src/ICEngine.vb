@@ -87,9 +87,9 @@ Module ICEngine
         End Try
     End Function
     Public Function DoesProcessExist(ByVal processname As String) As Object
-        Dim pname() As System.Diagnostics.Process
-        pname = System.Diagnostics.Process.GetProcessesByName(processname.ToString())
-        If pname.Count > 0 Then
+        Dim procs() As System.Diagnostics.Process
+        procs = System.Diagnostics.Process.GetProcessesByName(processname.ToString())
+        If procs.Count > 0 Then
             Return True
         Else
             Return False

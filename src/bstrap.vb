@@ -137,10 +137,10 @@ Public Class bstrap
             pc("CC") 'compatibility check
             inc(5)
             cs("Checking applications for compatibility problems...")
-            Dim iever As String = "C:\Program Files\Internet Explorer"
+            Dim ieDir As String = "C:\Program Files\Internet Explorer"
             ' Only this fixed path is checked. A copy installed anywhere else counts as missing
             ' and hides both IE menu items.
-            If My.Computer.FileSystem.FileExists(iever & "\iexplore.exe") Then
+            If My.Computer.FileSystem.FileExists(ieDir & "\iexplore.exe") Then
                 Form1.disableIE = False
                 pc("CP") ' Compatibility Passed
             Else
@@ -219,7 +219,7 @@ Public Class bstrap
 
         ' Parents are listed before their children. A folder that fails is logged and the loop
         ' moves on.
-        Dim SCflst As String() = {rootDir, _
+        Dim folders As String() = {rootDir, _
           "c:\melsatix\aps", _
           "c:\melsatix\events", _
           "c:\melsatix\inf", _
@@ -240,16 +240,16 @@ Public Class bstrap
           programsPrefix & "fmgrv2", _
           programsPrefix & "fmgrv2\locs", _
           programsPrefix & "sowarn"}
-        For lp = 0 To SCflst.Length - 1
-            cs("[BSTRAP] [initFS] Checking " & SCflst(lp).ToString)
-            Debug.WriteLine("[bstrap] [initFS] Checking " & SCflst(lp).ToString)
-            If My.Computer.FileSystem.DirectoryExists(SCflst(lp)) Then
+        For lp = 0 To folders.Length - 1
+            cs("[BSTRAP] [initFS] Checking " & folders(lp))
+            Debug.WriteLine("[bstrap] [initFS] Checking " & folders(lp))
+            If My.Computer.FileSystem.DirectoryExists(folders(lp)) Then
                 'do nothing
             Else
                 Try
-                    My.Computer.FileSystem.CreateDirectory(SCflst(lp))
+                    My.Computer.FileSystem.CreateDirectory(folders(lp))
                 Catch ex As Exception
-                    cs("Failure updating " & SCflst(lp).ToString)
+                    cs("Failure updating " & folders(lp))
                 End Try
             End If
         Next
