@@ -289,7 +289,6 @@ Partial Public Class Form1
             Me.log("[F1] [DockWatch] Starting now....")
             dockwatch.Show()
 
-            Dim dumpyn As Boolean = False
             ' Any process whose name appears anywhere in this exclusion text is skipped, including
             ' names that are only part of a longer entry.
             Dim excludedProcs As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
