@@ -59,7 +59,7 @@ Partial Public Class Form1
         Process.Start("cmd")
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles netchecker.Tick
+    Private Sub netchecker_Tick(sender As Object, e As EventArgs) Handles netchecker.Tick
         Try
             If My.Computer.Network.IsAvailable Then
                 If My.Computer.Network.Ping("www.google.com") Then
@@ -195,7 +195,7 @@ Partial Public Class Form1
         Dim yValue As Integer = My.Computer.Screen.Bounds.Height - 40
         Dim xValue As Integer = My.Computer.Screen.Bounds.Width
         Me.Location = New System.Drawing.Point(0, yValue)
-        Me.Size = New Point(xValue, 40)
+        Me.Size = New Size(xValue, 40)
         Me.ToolStrip1.Size = Me.Size
         Me.TopMost = True
         Me.BringToFront()
@@ -215,7 +215,7 @@ Partial Public Class Form1
 
     Private Sub AceyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AceyToolStripMenuItem.Click
         Dim aceywarning As Integer = MsgBox("Are you sure you want to enable ACEY?" & Environment.NewLine & "This is highly NOT recommended if you don't know what you are doing!", MsgBoxStyle.YesNoCancel, "Acey")
-        If aceywarning = 6 Then
+        If aceywarning = MsgBoxResult.Yes Then
             My.Computer.FileSystem.WriteAllText("c:\sccwgui\acey.dll", "true", False)
         Else
 
@@ -285,13 +285,13 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         STRES.Show()
-        Dim countdwnz As New confrestzdrp()
-        countdwnz.AppNM = Me.Text.ToString
-        countdwnz.apptp = "Reload TalneVia"
-        countdwnz.ShowDialog()
+        Dim confirm As New confrestzdrp()
+        confirm.AppNM = Me.Text
+        confirm.apptp = "Reload TalneVia"
+        confirm.ShowDialog()
 
-        If CBool(STRES.RS) = False Then
-        ElseIf CBool(STRES.RS) = True Then
+        If STRES.RS = False Then
+        ElseIf STRES.RS = True Then
             Try
                 Application.Restart()
 
@@ -320,7 +320,7 @@ Partial Public Class Form1
         csv2menu.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ModularityMenu_TaskManager.Click
+    Private Sub ModularityMenu_TaskManager_Click(sender As Object, e As EventArgs) Handles ModularityMenu_TaskManager.Click
         Dim taskmgrhndlr As String = ModularityAppsDir & "tasklistz.ckpg"
         Try
             If ICEngine.CheckForFile(taskmgrhndlr) = True Then
@@ -340,7 +340,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         If Me.Opacity = 0.85 Then
         Else

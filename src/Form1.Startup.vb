@@ -10,10 +10,10 @@ Partial Public Class Form1
 
     Private loglocation As String = "C:\melsatix\CGUI-Backend.log"
     Public isdevmode As Boolean = False
-    Public guestaccount As [Object] = False
-    Public appname As [Object] = "MELSATIX "
-    Public appver As [Object] = "v1.2.4 Series | B123647 Base"
-    Public isdevbuild As [Object] = False
+    Public guestaccount As Object = False
+    Public appname As Object = "MELSATIX "
+    Public appver As Object = "v1.2.4 Series | B123647 Base"
+    Public isdevbuild As Object = False
     Public disableIE As Boolean = False
     Public appopacit As Double = 1
     Public curres As String = ""
@@ -22,7 +22,7 @@ Partial Public Class Form1
     Public UnsignedAppCrashTag As String = "F1 runtime Application"
     Public unsignedAppCrashLog As String = "An error occurred but the exception was Not received."
     Public isVM As Boolean = False
-    Public tStop As Integer = 0
+    Public dockwatchCount As Integer = 0
     Public curdocks As List(Of String) = New List(Of String)
     Public showAppsOnTaskbar As Boolean = False
     Public privatebuild As Boolean = True
@@ -47,7 +47,7 @@ Partial Public Class Form1
     ''' This never throws. It returns False when the write fails. Each entry starts with a newline,
     ''' so entries are appended one per line.
     ''' </summary>
-    Public Function log(ByVal text As String) As [Object]
+    Public Function log(ByVal text As String) As Object
         Try
             My.Computer.FileSystem.WriteAllText(loglocation.ToString, Environment.NewLine + "[CGUI] [F1] " + text, True)
             Return True
@@ -90,7 +90,7 @@ Partial Public Class Form1
     ''' This returns False both when the file is absent and when the check throws. On a throw it
     ''' records the error in the crash fields but does not show the dialog.
     ''' </summary>
-    Public Function CheckForFile(ByVal Path2File As String) As [Object]
+    Public Function CheckForFile(ByVal Path2File As String) As Object
         Try
             If My.Computer.FileSystem.FileExists(Path2File.ToString) = True Then
                 Return True
@@ -198,10 +198,10 @@ Partial Public Class Form1
         guestaccount = True
         Me.log("[F1] Calling BStrap to initiate init process, speed enhancement fix 07/03/2020")
         Me.log("[F1] bstrap start time: " + Date.Now)
-        Dim bssss As New bstrap
+        Dim bootstrap As New bstrap
         ' ShowDialog blocks here until the bootstrap form closes, so everything below waits for
         ' it.
-        bssss.ShowDialog()
+        bootstrap.ShowDialog()
 
         Me.log("[" + My.Application.Info.AssemblyName + "] [F1] ")
 
@@ -210,7 +210,7 @@ Partial Public Class Form1
         Dim h As Integer = My.Computer.Screen.Bounds.Height - 40
         Dim w As Integer = My.Computer.Screen.Bounds.Width
         Me.Location = New Point(0, h)
-        Me.Size = New Drawing.Point(w, 40)
+        Me.Size = New Size(w, 40)
         ToolStrip1.Size = Me.Size
         Me.TopMost = True
         Me.BringToFront()
@@ -232,38 +232,38 @@ Partial Public Class Form1
         Me.log("[F1] Performing Virtual Machine Check....")
         ' The disVM.cgui marker only hides the VM warning window; isVM is still set when a
         ' hypervisor model is found.
-        Dim xrx As Boolean = True
+        Dim showVMWarning As Boolean = True
         If My.Computer.FileSystem.FileExists("c:\melsatix\disVM.cgui") Then
-            xrx = False
+            showVMWarning = False
         Else
-            xrx = True
+            showVMWarning = True
         End If
         Me.log("[F1] Checking Win32 api now...")
-        Dim fin As String = "Nothing"
+        Dim model As String = "Nothing"
         Dim vmb As New vboxwarning
         Dim searcher As New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem")
-        For Each os As ManagementBaseObject In searcher.Get()
+        For Each computer As ManagementBaseObject In searcher.Get()
             ' Only the model of the last returned object is kept. If the query returns nothing,
-            ' fin stays "Nothing" and matches no branch below.
-            fin = os("model").ToString
+            ' model stays "Nothing" and matches no branch below.
+            model = computer("model").ToString
             Me.log("[F1] Gathering information...")
         Next
-        If fin.Contains("Virtual Machine") Then
+        If model.Contains("Virtual Machine") Then
             vmb.Text = vmb.Text + " | Hyper-V"
             isVM = True
 
             Me.log("[F1] VMdetect, Hyper-V")
-        ElseIf fin.Contains("VirtualBox") Then
+        ElseIf model.Contains("VirtualBox") Then
             vmb.Text = vmb.Text + " | VirtualBox Virtual Machine"
             isVM = True
 
             Me.log("[F1] VMdetect, VirtualBox")
-        ElseIf fin.Contains("VMware7,1") Then
+        ElseIf model.Contains("VMware7,1") Then
             vmb.Text = vmb.Text + " | VMware Workstation Virtual Machine"
             isVM = True
 
             Me.log("[F1] VMdetect, Vmware Workstation")
-        ElseIf fin.Contains("VMware") Then
+        ElseIf model.Contains("VMware") Then
             vmb.Text = vmb.Text + " | VMware Virtual Machine"
             vmb.TopMost = True
             isVM = True
@@ -273,7 +273,7 @@ Partial Public Class Form1
         End If
         Me.log("[F1] VMdetect Complete.")
         If isVM = True Then
-            If xrx = True Then
+            If showVMWarning = True Then
                 vmb.TopMost = True
                 vmb.Show()
             Else
@@ -289,13 +289,12 @@ Partial Public Class Form1
             Me.log("[F1] [DockWatch] Starting now....")
             dockwatch.Show()
 
-            Dim dumpyn As Boolean = False
             ' Any process whose name appears anywhere in this exclusion text is skipped, including
             ' names that are only part of a longer entry.
-            Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
-            Dim ie As Diagnostics.Process
-            For Each ie In System.Diagnostics.Process.GetProcesses
-                If txtx.Contains(ie.ProcessName.ToString) Then
+            Dim excludedProcs As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
+            Dim proc As Diagnostics.Process
+            For Each proc In System.Diagnostics.Process.GetProcesses
+                If excludedProcs.Contains(proc.ProcessName) Then
                     'Don't add entry.
                 Else
 
@@ -309,20 +308,20 @@ Partial Public Class Form1
                             Catch
 
                             End Try
-                            If ctl.text.ToString = ie.ProcessName.ToString Then
+                            If ctl.text.ToString = proc.ProcessName Then
                                 present = True
                             End If
                         Next
                         If present = False Then
 
-                            Dim tzsd As New ToolStripButton
-                            With tzsd
-                                .Text = ie.ProcessName.ToString
+                            Dim dockButton As New ToolStripButton
+                            With dockButton
+                                .Text = proc.ProcessName
                                 .DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
-                                .Tag = ie.ProcessName.ToString
+                                .Tag = proc.ProcessName
                             End With
-                            ToolStrip1.Items.Add(tzsd)
-                            AddHandler tzsd.Click, AddressOf alas_click
+                            ToolStrip1.Items.Add(dockButton)
+                            AddHandler dockButton.Click, AddressOf alas_click
 
                         End If
                     Catch ex As Exception
@@ -331,11 +330,11 @@ Partial Public Class Form1
                 End If
 
             Next
-            ' tStop is not reset here, so the numbers continue from any earlier count;
+            ' dockwatchCount is not reset here, so the numbers continue from any earlier count;
             ' updateDockWatch resets it first.
-            For Each zx As Object In ToolStrip1.Items
-                tStop = tStop + 1
-                dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & tStop & "]" & zx.Text.ToString)
+            For Each item As Object In ToolStrip1.Items
+                dockwatchCount = dockwatchCount + 1
+                dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & dockwatchCount & "]" & item.Text.ToString)
             Next
 
         Else
@@ -378,8 +377,8 @@ Partial Public Class Form1
         OngoingThing.log("[F1] Initial Startup Phase complete. Startup Monitor will remain present until crucial services have finished starting...")
         ' This pins the current size as the maximum, so the bar cannot grow beyond the width and
         ' height set above.
-        Me.MaximumSize = New Point(Me.Size.Width, Me.Size.Height)
-        TableLayoutPanel1.MaximumSize = New Point(Me.Size.Width, 100)
+        Me.MaximumSize = New Size(Me.Size.Width, Me.Size.Height)
+        TableLayoutPanel1.MaximumSize = New Size(Me.Size.Width, 100)
 
         ' The antivirus icon depends on whether a process named MsMpEng is running at this moment
         ' in startup.
@@ -407,11 +406,11 @@ Partial Public Class Form1
 
     Public Sub updateDockWatch()
         ' Resetting first makes the listing number ToolStrip4 items from 1 on each call.
-        tStop = 0
+        dockwatchCount = 0
         dockwatch.TextBox1.Clear()
-        For Each zx As Object In ToolStrip4.Items
-            tStop = tStop + 1
-            dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & tStop & "]" & zx.Text.ToString)
+        For Each item As Object In ToolStrip4.Items
+            dockwatchCount = dockwatchCount + 1
+            dockwatch.TextBox1.AppendText(Environment.NewLine & "[" & dockwatchCount & "]" & item.Text.ToString)
         Next
     End Sub
 
@@ -445,13 +444,13 @@ Partial Public Class Form1
                         curdocks.Add(ctl.text.ToString)
                     End If
                 Next
-                Dim srcx2 As Integer = 0
+                Dim skippedItems As Integer = 0
                 For Each ctl As Object In ToolStrip4.Items
                     Try
                         ' The counter reaches 13 only after thirteen items, so the first 13 items
                         ' of ToolStrip4 are never looked up by process name; the lookup starts at
                         ' the 14th item.
-                        If srcx2 > 12 Then
+                        If skippedItems > 12 Then
                             Dim procz() As Process = Process.GetProcessesByName(ctl.text)
                             If procz.Count > 0 Then
 
@@ -464,7 +463,7 @@ Partial Public Class Form1
 
                             End If
                         Else
-                            srcx2 = srcx2 + 1
+                            skippedItems = skippedItems + 1
                         End If
                     Catch ex As Exception
 
@@ -474,8 +473,8 @@ Partial Public Class Form1
                     log("detect")
                     ' The file is read again for every process on every tick. If it is missing,
                     ' the read throws and the Catch below shows the crash dialog.
-                    Dim txtx As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
-                    If txtx.Contains(prox.ProcessName.ToString) Then
+                    Dim excludedProcs As String = My.Computer.FileSystem.ReadAllText("C:\melsatix\CGSYSPROC.gui")
+                    If excludedProcs.Contains(prox.ProcessName) Then
                         'Do nothing
                     Else
                         If curdocks.Contains(prox.ProcessName.ToString) Then 'Check if its already in the taskbar.
@@ -498,11 +497,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub alas_click(sender As Object, e As EventArgs)
-        Dim sdf As New taskzchooseact
+        Dim chooser As New taskzchooseact
         ' For a ToolStripItem, ToString gives its Text, which here is the process name set when
         ' the button was made.
-        sdf.Tag = sender.ToString
-        sdf.Show()
+        chooser.Tag = sender.ToString
+        chooser.Show()
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -519,8 +518,8 @@ Partial Public Class Form1
 
         ElseIf STRES.RS = True Then
             ' Only Yes ends the program. No and Cancel fall through to closing STRES.
-            Dim yfhui As Integer = MsgBox("Are you sure you want to close TalneVia?", MsgBoxStyle.YesNoCancel)
-            If yfhui = MsgBoxResult.Yes Then
+            Dim answer As Integer = MsgBox("Are you sure you want to close TalneVia?", MsgBoxStyle.YesNoCancel)
+            If answer = MsgBoxResult.Yes Then
                 End
             Else
 
